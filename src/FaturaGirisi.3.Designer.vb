@@ -1,0 +1,4 @@
+Partial Class FaturaGirisi
+    Inherits System.Windows.Forms.Form
+
+End Class
