@@ -1,0 +1,17 @@
+Option Strict On
+Option Explicit On
+
+
+Public Class StandartRapor
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "StandartRapor.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+End Class
