@@ -1,0 +1,83 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms the way a user does, on one thread (the forms' default instances belong
+''' to the thread that made them), and answers the message boxes and dialogs they open.
+''' </summary>
+Public Module Ui
+
+    Private ReadOnly work As New BlockingCollection(Of Action)()
+    Private ReadOnly worker As Thread = StartWorker()
+
+    Private Function StartWorker() As Thread
+        Dim t As New Thread(Sub()
+                                For Each item In work.GetConsumingEnumerable()
+                                    item()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs the action on the forms' thread and passes its exception on.</summary>
+    Public Sub Run(ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            work.Add(Sub()
+                         Try
+                             action()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action on the forms' thread; every message box it opens is answered with the given
+    ''' result and its text recorded, and every other modal form is handed to onDialog (if given) and closed.
+    ''' </summary>
+    Public Function Answering(ByVal result As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim messages As New List(Of String)
+        Run(Sub()
+                Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
+                AddHandler timer.Tick, Sub()
+                                           For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                               If Not f.Modal OrElse Not f.Visible Then Continue For
+                                               If f.GetType().Name = "MessageBoxForm" Then
+                                                   messages.Add(MessageText(f))
+                                                   f.DialogResult = result
+                                               ElseIf onDialog IsNot Nothing Then
+                                                   onDialog(f)
+                                                   f.Close()
+                                               End If
+                                           Next
+                                       End Sub
+                timer.Start()
+                Try
+                    action()
+                Finally
+                    timer.Stop()
+                    timer.Dispose()
+                End Try
+            End Sub)
+        Return messages
+    End Function
+
+    Private Function MessageText(ByVal box As Form) As String
+        Dim texts = box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Where(Function(fi) fi.FieldType Is GetType(String)) _
+            .Select(Function(fi) CStr(fi.GetValue(box))) _
+            .Where(Function(s) Not String.IsNullOrEmpty(s) AndAlso s <> box.Text)
+        Return String.Join(" ", texts)
+    End Function
+
+End Module
