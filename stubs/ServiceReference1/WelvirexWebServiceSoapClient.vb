@@ -65,7 +65,7 @@ Namespace ServiceReference1
 
         ' ---------------------------------------------------------------- rewriting T-SQL -> PostgreSQL
 
-        Public Shared Function Rewrite(ByVal sql As String, ByVal cn As NpgsqlConnection) As String
+        Private Shared Function Rewrite(ByVal sql As String, ByVal cn As NpgsqlConnection) As String
             LoadTypes(cn)
             Dim t As List(Of String) = Tokenize(sql.Replace("▓"c, "'"c).Replace("░"c, "%"c))
             If t.Count = 0 Then Return sql
