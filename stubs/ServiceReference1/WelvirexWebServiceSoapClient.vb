@@ -50,7 +50,7 @@ Namespace ServiceReference1
         End Function
 
         Private Shared Sub LoadTypes(ByVal cn As NpgsqlConnection)
-            If Types IsNot Nothing Then Return
+            If Types IsNot Nothing AndAlso Types.Count > 0 Then Return
             Dim d As New Dictionary(Of String, Dictionary(Of String, String))
             Using cmd As New NpgsqlCommand("SELECT table_name, column_name, data_type FROM information_schema.columns WHERE table_schema = current_schema()", cn)
                 Using r As NpgsqlDataReader = cmd.ExecuteReader()
