@@ -41,6 +41,7 @@ Friend Class Ana_Menu
 
 
         Giris.ShowDialog()
+        AnaGiris()
         Try
             Me.BackgroundImage = Image.FromFile(ScreenMode)
         Catch ex As Exception
