@@ -70,8 +70,8 @@ Partial Class CikanKargoListesi
         Me.FATURA_NO = New System.Windows.Forms.TextBox()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.VADE_TARIHI = New System.Windows.Forms.DateTimePicker()
-        Me.ATF_TARIH = New System.Windows.Forms.DateTimePicker()
+        Me.VADE_TARIHI = New BellaZo.DateTimePicker()
+        Me.ATF_TARIH = New BellaZo.DateTimePicker()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Panel5 = New System.Windows.Forms.Panel()
@@ -96,8 +96,8 @@ Partial Class CikanKargoListesi
         Me.Onaylama = New System.Windows.Forms.ToolStripMenuItem()
         Me.BEKLEYIN = New System.Windows.Forms.ToolStripMenuItem()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.TESLIM_SAAT = New System.Windows.Forms.DateTimePicker()
-        Me.TESLIM_TARIHI = New System.Windows.Forms.DateTimePicker()
+        Me.TESLIM_SAAT = New BellaZo.DateTimePicker()
+        Me.TESLIM_TARIHI = New BellaZo.DateTimePicker()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TC_KIMLIK = New System.Windows.Forms.ComboBox()
         Me.TESLIM_ALAN = New System.Windows.Forms.ComboBox()
@@ -107,8 +107,8 @@ Partial Class CikanKargoListesi
         Me.Label29 = New System.Windows.Forms.Label()
         Me.TESLIM_DURUMU = New System.Windows.Forms.CheckBox()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker()
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker()
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker()
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker()
         Me.DetayPanel = New System.Windows.Forms.Panel()
         Me.DipToplam = New System.Windows.Forms.TableLayoutPanel()
         Me.FATURA_ADET = New System.Windows.Forms.Label()
@@ -1468,8 +1468,8 @@ Partial Class CikanKargoListesi
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
@@ -1495,7 +1495,7 @@ Partial Class CikanKargoListesi
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents TESLIM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TC_KIMLIK As System.Windows.Forms.ComboBox
     Friend WithEvents TESLIM_ALAN As System.Windows.Forms.ComboBox
@@ -1505,9 +1505,9 @@ Partial Class CikanKargoListesi
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents TESLIM_DURUMU As System.Windows.Forms.CheckBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents TESLIM_SAAT As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_SAAT As BellaZo.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Onaylama As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BIRIM_LISTESI As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents DetayPanel As System.Windows.Forms.Panel

@@ -68,8 +68,8 @@ Partial Class FaturaBorclandir
         Me.FATURA_NO = New System.Windows.Forms.TextBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
-        Me.VADE_TARIHI = New System.Windows.Forms.DateTimePicker
-        Me.ATF_TARIH = New System.Windows.Forms.DateTimePicker
+        Me.VADE_TARIHI = New BellaZo.DateTimePicker
+        Me.ATF_TARIH = New BellaZo.DateTimePicker
         Me.Label6 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Panel5 = New System.Windows.Forms.Panel
@@ -87,7 +87,7 @@ Partial Class FaturaBorclandir
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.BIRIM_LISTESI = New System.Windows.Forms.ComboBox
         Me.Button3 = New System.Windows.Forms.Button
-        Me.ISLEM_TARIHI = New System.Windows.Forms.DateTimePicker
+        Me.ISLEM_TARIHI = New BellaZo.DateTimePicker
         Me.Label30 = New System.Windows.Forms.Label
         Me.YONLENDIRME_NEDENI = New System.Windows.Forms.ComboBox
         Me.Label10 = New System.Windows.Forms.Label
@@ -1091,8 +1091,8 @@ Partial Class FaturaBorclandir
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
@@ -1116,7 +1116,7 @@ Partial Class FaturaBorclandir
     Friend WithEvents YONLENDIRME_NEDENI As System.Windows.Forms.ComboBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents ISLEM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ISLEM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents BIRIM_LISTESI As System.Windows.Forms.ComboBox
     Friend WithEvents Label21 As System.Windows.Forms.Label

@@ -72,7 +72,7 @@ Partial Class FaturaGirisi
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents IRSALIYE_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents IRSALIYE_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents IRSALIYE_NO As System.Windows.Forms.TextBox
     Friend WithEvents Label24 As System.Windows.Forms.Label
@@ -98,8 +98,8 @@ Partial Class FaturaGirisi
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel

@@ -68,8 +68,8 @@ Partial Class FaturasizAtfler
         Me.FATURA_NO = New System.Windows.Forms.TextBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
-        Me.VADE_TARIHI = New System.Windows.Forms.DateTimePicker
-        Me.ATF_TARIH = New System.Windows.Forms.DateTimePicker
+        Me.VADE_TARIHI = New BellaZo.DateTimePicker
+        Me.ATF_TARIH = New BellaZo.DateTimePicker
         Me.Label6 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Panel5 = New System.Windows.Forms.Panel
@@ -94,8 +94,8 @@ Partial Class FaturasizAtfler
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.Yenile = New System.Windows.Forms.ToolStripMenuItem
         Me.Panel1 = New System.Windows.Forms.Panel
-        Me.TESLIM_SAAT = New System.Windows.Forms.DateTimePicker
-        Me.TESLIM_TARIHI = New System.Windows.Forms.DateTimePicker
+        Me.TESLIM_SAAT = New BellaZo.DateTimePicker
+        Me.TESLIM_TARIHI = New BellaZo.DateTimePicker
         Me.Label1 = New System.Windows.Forms.Label
         Me.TC_KIMLIK = New System.Windows.Forms.ComboBox
         Me.TESLIM_ALAN = New System.Windows.Forms.ComboBox
@@ -107,8 +107,8 @@ Partial Class FaturasizAtfler
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Label17 = New System.Windows.Forms.Label
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker
         Me.Panel8.SuspendLayout()
         Me.Panel7.SuspendLayout()
         Me.Panel4.SuspendLayout()
@@ -1173,8 +1173,8 @@ Partial Class FaturasizAtfler
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
@@ -1203,7 +1203,7 @@ Partial Class FaturasizAtfler
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents TESLIM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TC_KIMLIK As System.Windows.Forms.ComboBox
     Friend WithEvents TESLIM_ALAN As System.Windows.Forms.ComboBox
@@ -1215,8 +1215,8 @@ Partial Class FaturasizAtfler
     Private WithEvents Button3 As System.Windows.Forms.Button
     Private WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents TESLIM_SAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_SAAT As BellaZo.DateTimePicker
     Friend WithEvents Yenile As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
 End Class

@@ -40,8 +40,8 @@ Partial Class GelenKargoRaporu
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
@@ -67,7 +67,7 @@ Partial Class GelenKargoRaporu
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents TESLIM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TC_KIMLIK As System.Windows.Forms.ComboBox
     Friend WithEvents TESLIM_ALAN As System.Windows.Forms.ComboBox
@@ -77,6 +77,6 @@ Partial Class GelenKargoRaporu
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents TESLIM_DURUMU As System.Windows.Forms.CheckBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents TESLIM_SAAT As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TESLIM_SAAT As BellaZo.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
 End Class

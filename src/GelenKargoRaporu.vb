@@ -8,7 +8,7 @@ Partial Public Class GelenKargoRaporu
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Onaylama As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BIRIM_LISTESI As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents DetayPanel As System.Windows.Forms.Panel

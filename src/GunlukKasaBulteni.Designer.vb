@@ -33,8 +33,8 @@ Partial Class GunlukKasaBulteni
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents Listele As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Yazdir As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents DA_UA_TUTAR As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -28,7 +28,7 @@ Partial Class KasaFisi
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.FIS_TIPI = New System.Windows.Forms.ComboBox()
-        Me.ISLEM_TARIHI = New System.Windows.Forms.DateTimePicker()
+        Me.ISLEM_TARIHI = New BellaZo.DateTimePicker()
         Me.SECILEN_REF = New System.Windows.Forms.TextBox()
         Me.HESAP_ADI = New System.Windows.Forms.TextBox()
         Me.HesapSecButton = New System.Windows.Forms.Button()
@@ -206,7 +206,7 @@ Partial Class KasaFisi
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents FIS_TIPI As System.Windows.Forms.ComboBox
-    Friend WithEvents ISLEM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ISLEM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents SECILEN_REF As System.Windows.Forms.TextBox
     Friend WithEvents HESAP_ADI As System.Windows.Forms.TextBox
     Friend WithEvents HesapSecButton As System.Windows.Forms.Button

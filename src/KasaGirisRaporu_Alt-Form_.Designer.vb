@@ -33,8 +33,8 @@ Partial Class KasaGirisRaporu
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SECILEN_REF = New System.Windows.Forms.ToolStripTextBox()
         Me.BEKLEYIN = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker()
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker()
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker()
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -172,8 +172,8 @@ Partial Class KasaGirisRaporu
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
     Friend WithEvents SECILEN_REF As ToolStripTextBox
     Private WithEvents BIRIM_LISTESI As ToolStripComboBox
     Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem

@@ -41,9 +41,9 @@ Partial Class KasaIslemleriOnay
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.SECIM = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Panel8 = New System.Windows.Forms.Panel()
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker()
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker()
-        Me.ISLEM_TARIHI = New System.Windows.Forms.DateTimePicker()
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker()
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker()
+        Me.ISLEM_TARIHI = New BellaZo.DateTimePicker()
         Me.MenuStrip1.SuspendLayout()
         Me.Panel7.SuspendLayout()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -295,10 +295,10 @@ Partial Class KasaIslemleriOnay
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents ISLEM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ISLEM_TARIHI As BellaZo.DateTimePicker
     Private WithEvents FIS_DURUMU As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ISLEM_TIPI As System.Windows.Forms.ComboBox
 End Class

@@ -33,8 +33,8 @@ Partial Class KasaOzetRaporu
         Me.Listele = New System.Windows.Forms.ToolStripMenuItem
         Me.Yazdir = New System.Windows.Forms.ToolStripMenuItem
         Me.BEKLEYIN = New System.Windows.Forms.ToolStripMenuItem
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.DETAY = New System.Windows.Forms.DataGridViewButtonColumn
@@ -335,8 +335,8 @@ Partial Class KasaOzetRaporu
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents Listele As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Yazdir As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents DETAY As System.Windows.Forms.DataGridViewButtonColumn

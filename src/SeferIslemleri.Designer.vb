@@ -35,7 +35,7 @@ Partial Class SeferIslemleri
         Me.Ustsatir = New System.Windows.Forms.PictureBox()
         Me.YARDIMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CIKIS_MERKEZI = New System.Windows.Forms.ComboBox()
-        Me.SEFER_TARIHI = New System.Windows.Forms.DateTimePicker()
+        Me.SEFER_TARIHI = New BellaZo.DateTimePicker()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -630,7 +630,7 @@ Partial Class SeferIslemleri
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents YARDIMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CIKIS_MERKEZI As System.Windows.Forms.ComboBox
-    Friend WithEvents SEFER_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SEFER_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -49,8 +49,8 @@ Partial Class TopluFaturalama
         Me.GN_UNVANI = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.FATURA_NO = New System.Windows.Forms.TextBox()
-        Me.VADE_TARIHI = New System.Windows.Forms.DateTimePicker()
-        Me.FATURA_TARIHI = New System.Windows.Forms.DateTimePicker()
+        Me.VADE_TARIHI = New BellaZo.DateTimePicker()
+        Me.FATURA_TARIHI = New BellaZo.DateTimePicker()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
@@ -90,8 +90,8 @@ Partial Class TopluFaturalama
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         Me.SECIM2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Panel8 = New System.Windows.Forms.Panel()
-        Me.BITTIS_TARIH = New System.Windows.Forms.DateTimePicker()
-        Me.BASLA_TARIH = New System.Windows.Forms.DateTimePicker()
+        Me.BITTIS_TARIH = New BellaZo.DateTimePicker()
+        Me.BASLA_TARIH = New BellaZo.DateTimePicker()
         Me.Panel4.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel6.SuspendLayout()
@@ -927,8 +927,8 @@ Partial Class TopluFaturalama
     Friend WithEvents GN_UNVANI As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents FATURA_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents FATURA_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
@@ -976,6 +976,6 @@ Partial Class TopluFaturalama
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents AramaButtonu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BITTIS_TARIH As System.Windows.Forms.DateTimePicker
-    Friend WithEvents BASLA_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BITTIS_TARIH As BellaZo.DateTimePicker
+    Friend WithEvents BASLA_TARIH As BellaZo.DateTimePicker
 End Class
