@@ -1,0 +1,260 @@
+''' <summary>
+''' Moves an undelivered waybill of the acting unit to another branch: ATFLER.VARIS_BIRIM,
+''' AKTARMA_REF and HAT_REF take the new branch's values, and a SEFERDTY movement line records it.
+''' </summary>
+Public Class KargoYonlendirme
+    Private Sub KargoYonlendirme_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Temizle()
+        ISLEM_TARIHI.Text = BU_GUN
+        KargoListesi()
+        Birimlistesial()
+
+    End Sub
+
+
+    Sub Birimlistesial()
+
+        Datalar.Tables.Clear()
+        BIRIM_LISTESI.Items.Clear()
+
+        Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_TIPI,BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_TIPI=▓ŞUBE MÜDÜRLÜĞÜ▓", SaveCommand)
+        For Each ROW As DataRow In Datalar.Tables(0).Rows
+            BIRIM_LISTESI.Items.Add(TAMAMLA3(ROW.Item("BIRIM_KODU").ToString) & " - " & ROW.Item("BIRIM_ADI").ToString)
+        Next
+        BIRIM_LISTESI.SelectedIndex = -1
+
+    End Sub
+
+    ''' <summary>
+    ''' The acting unit's undelivered waybills: those whose destination it is, as in the delivery
+    ''' list (TeslimatGirisleri). The search text is user input and is sanitised before use.
+    ''' </summary>
+    Sub KargoListesi()
+        Try
+            Dim ARANAN As String = Sorgulama.Text.Replace("▓", "").Replace("'", "''")
+            SendCommand = "SELECT ATF_TARIH,ATF_NUMARA=ATF_SERI+ATF_NO,REF_KODU,ATF_SERI,ATF_NO,FAT_NUMARA=FATURA_SERI+FATURA_NO,FATURA_SERI,FATURA_NO,TESLIM_DURUMU,TESLIM_ALAN,TC_KIMLIK,DEVIR_NEDENI,TESLIM_SAAT,GN_UNVANI,GN_ADRES,GN_ILCE,GN_IL,GN_EPOSTA,GN_TEL,GN_VERGID,GN_VERGIN,AL_UNVANI,AL_ADRES,AL_ILCE,AL_IL,AL_EPOSTA,AL_TEL,AL_VERGID,AL_VERGIN,IRSALIYE_TARIHI,IRSALIYE_NO,EMTIA_TIPI,KARGO_TIPI,ODEME_TIPI,VADE_TARIHI,PAKET_TIPI,PARCA_ADET,KARGO_HACMI,SIGORTA_DURUMU,SIGORTA_ORAN,KDV_ORAN,ISKONTO_ORAN,TASIMA_TUTARI,SIGORTA_PRIMI,ISKONTO_TUTARI,KDV_TUTARI,MATRAH_TUTARI,FATURA_TUTARI,TUTAR_YAZIYLA,CIKIS_SUBE=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.BIRIM_REF),  VARIS_SUBE=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.VARIS_BIRIM),AKTARMA_ADI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.AKTARMA_REF),BOLGE_ADI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.BOLGE_REF),HAT_ADI=(SELECT HAT_ADI FROM WELVIREX_" & FIRMA_REF & "_HATLAR WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.HAT_REF),FIRMA_ADI=(SELECT KISA_ADI FROM WELVIREX_FIRMA WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.FIRMA_REF),KULLANICI_ADI=(SELECT ADI_SOYADI FROM WELVIREX_" & FIRMA_REF & "_HESAPLAR WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.USER_REF)FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (ONAY_DURUMU=1 AND TESLIM_DURUMU=0 AND ACTIVE=1) AND VARIS_BIRIM=▓" & SECILEN_BIRIMREF & "▓ AND (AL_UNVANI LIKE ▓░" & ARANAN & "░▓ OR ATF_NO LIKE ▓░" & ARANAN & "░▓)"
+            Datalar.Tables.Clear()
+            Datalar = Service.ReadData(SendCommand, SaveCommand)
+            FATURA_SAYISI.Text = Datalar.Tables(0).Rows.Count()
+            DataGridView1.DataSource() = Datalar.Tables(0)
+
+            '' KULLANILMAYAN COLUMNSLAR ÖNCE GİZLENİR
+            For x = 0 To DataGridView1.Columns.Count - 1
+                DataGridView1.Columns.Item(x).Visible = False
+            Next
+            GridSetings()
+            Sorgulama.Text = ""
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
+        End Try
+    End Sub
+    Sub GridSetings()
+        On Error Resume Next
+        DataGridView1.Columns("ATF_TARIH").Visible = True
+        DataGridView1.Columns("FAT_NUMARA").Visible = True
+        DataGridView1.Columns("ATF_NUMARA").Visible = True
+        DataGridView1.Columns("GN_UNVANI").Visible = True
+        DataGridView1.Columns("AL_UNVANI").Visible = True
+        DataGridView1.Columns("FATURA_TUTARI").Visible = True
+
+        DataGridView1.Columns("FAT_NUMARA").HeaderText = "FATURA NO"
+        DataGridView1.Columns("ATF_NUMARA").HeaderText = "ATF NO"
+        DataGridView1.Columns("GN_UNVANI").HeaderText = "GÖNDERİCİ ÜNVANI"
+        DataGridView1.Columns("AL_UNVANI").HeaderText = "ALICI ÜNVANI"
+        DataGridView1.Columns("FATURA_TUTARI").HeaderText = "FATURA TUTARI"
+
+        DataGridView1.Columns("ATF_TARIH").Width = 75
+        DataGridView1.Columns("FAT_NUMARA").Width = 75
+        DataGridView1.Columns("ATF_NUMARA").Width = 75
+        DataGridView1.Columns("GN_UNVANI").Width = 215
+        DataGridView1.Columns("AL_UNVANI").Width = 215
+        DataGridView1.Columns("FATURA_TUTARI").Width = 100
+
+        DataGridView1.Columns("FATURA_TUTARI").DefaultCellStyle.Format = "n2"
+        DataGridView1.Columns("FATURA_TUTARI").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+
+    End Sub
+
+    ''' <summary>
+    ''' The chosen branch's BIRIMLER row (REF_KODU, AKTARMA_REF, HAT_REF), read when the branch is
+    ''' picked, as FaturaGirisi derives a new waybill's destination.
+    ''' </summary>
+    Dim VARIS_REFKODU As String
+    Dim VARIS_AKTARMAREF As String
+    Dim VARIS_HATREF As String
+    Sub Temizle()
+        GECICI_REF = ""
+        KARGO_TIPI.Text = ""
+        ODEME_TIPI.Text = ""
+
+        ATF_SERI.Text = ""
+        ATF_NO.Text = ""
+        FATURA_SERI.Text = ""
+        FATURA_NO.Text = ""
+
+        AL_UNVANI.Text = ""
+        AL_ADRES.Text = ""
+        AL_IL.Text = ""
+        AL_ILCE.Text = ""
+        AL_VERGID.Text = ""
+        AL_VERGIN.Text = ""
+
+        VARIS_BIRIM.Text = ""
+        CIKIS_BIRIM.Text = ""
+
+        PARCA_ADET.Text = ""
+        KARGO_HACMI.Text = ""
+        TASIMA_TUTARI.Text = ""
+        ISKONTO_TUTARI.Text = ""
+        KDV_TUTARI.Text = ""
+        FATURA_TUTARI.Text = ""
+
+        ATF_TARIH.Text = ""
+        VADE_TARIHI.Text = ""
+        GN_UNVANI.Text = ""
+        GN_ADRES.Text = ""
+        GN_IL.Text = ""
+        GN_ILCE.Text = ""
+        GN_VERGID.Text = ""
+        GN_VERGIN.Text = ""
+
+        YONLENDIRME_NEDENI.Text = ""
+        BIRIM_LISTESI.SelectedIndex = -1
+    End Sub
+
+    Sub IslemBaslat()
+        If GECICI_REF = "" Then
+            MsgBox("YÖNLENDİRİLECEK KARGO SEÇMEDİNİZ!", MsgBoxStyle.Critical, "WELVIREX YAZILIM")
+        ElseIf BIRIM_LISTESI.SelectedIndex <= -1 Then
+            MsgBox("YÖNLENDİRİLECEK BİRİM SEÇMEDİNİZ!", MsgBoxStyle.Critical, "WELVIREX YAZILIM")
+        Else
+            Try
+                Seciminiz = MsgBox("KARGO YÖNLENDİRME KAYIT ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", MsgBoxStyle.YesNo, "WELVIREX YAZILIM")
+                If Seciminiz = vbYes Then
+                    Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET VARIS_BIRIM=▓" & VARIS_REFKODU & "▓,AKTARMA_REF=▓" & VARIS_AKTARMAREF & "▓,HAT_REF=▓" & VARIS_HATREF & "▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
+
+                    Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓0▓,▓" & ISLEM_TARIHI.Text & "▓,▓" & GECICI_REF & "▓,▓" & SECILEN_BIRIMREF & "▓,▓" & VARIS_REFKODU & "▓,▓" & YONLENDIRME_NEDENI.Text.Replace("▓", "").Replace("'", "''") & "▓,▓KARGO YÖNLENDİRME▓)", SaveCommand)
+
+                    Temizle()
+                    KargoListesi()
+
+                    MsgBox("BELİRTİLEN ŞUBEYE KARGO YÖNLENDİRMESİ YAPILDI", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "WELVIREX YAZILIM")
+            End Try
+        End If
+    End Sub
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        IslemBaslat()
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        HareketPanel.Visible = False
+
+    End Sub
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        HareketPanel.Visible = True
+    End Sub
+    Sub KargoHareket()
+        Try
+            SendCommand = "SELECT TARIH,ISLEM_TIPI SEFER_TIPI,KISA_ACIKLAMA,CIKIS_MERKEZI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_SEFERDTY.CIKIS_BIRIM),VARIS_MERKEZI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_SEFERDTY.VARIS_BIRIM), TELEFON=(SELECT TEL_NO FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_SEFERDTY.VARIS_BIRIM)  FROM WELVIREX_" & FIRMA_REF & "_SEFERDTY WHERE ATF_REF=▓" & GECICI_REF & "▓ ORDER BY REF_KODU ASC"
+            Datalar2.Tables.Clear()
+            Datalar2 = Service.ReadData(SendCommand, SaveCommand)
+            DataGridView2.DataSource() = Datalar2.Tables(0)
+
+            HGidSetings()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
+        End Try
+    End Sub
+
+    Sub HGidSetings()
+        On Error Resume Next
+        DataGridView2.Columns("TARIH").HeaderText = "TARİH"
+        DataGridView2.Columns("SEFER_TIPI").HeaderText = "HAREKET TİPİ"
+        DataGridView2.Columns("KISA_ACIKLAMA").HeaderText = "AÇIKLAMA"
+        DataGridView2.Columns("CIKIS_MERKEZI").HeaderText = "ÇIKIŞ MERKEZİ"
+        DataGridView2.Columns("VARIS_MERKEZI").HeaderText = "VARIŞ MERKEZİ"
+        DataGridView2.Columns("TELEFON").HeaderText = "BİRİM TELEFON"
+
+
+        DataGridView2.Columns("TARIH").Width = 70
+        DataGridView2.Columns("SEFER_TIPI").Width = 120
+        DataGridView2.Columns("KISA_ACIKLAMA").Width = 200
+        DataGridView2.Columns("CIKIS_MERKEZI").Width = 150
+        DataGridView2.Columns("VARIS_MERKEZI").Width = 150
+        DataGridView2.Columns("TELEFON").Width = 100
+
+
+    End Sub
+
+
+
+    Private Sub BIRIM_LISTESI_SelectedIndexChanged(sender As Object, e As EventArgs) Handles BIRIM_LISTESI.SelectedIndexChanged
+        Datalar.Tables.Clear()
+        Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_ADI,AKTARMA_REF,HAT_REF FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+        For Each ROW As DataRow In Datalar.Tables(0).Rows
+            BIRIM_LISTESI.Text = TAMAMLA3(ROW.Item("BIRIM_KODU").ToString) & " - " & ROW.Item("BIRIM_ADI").ToString
+            VARIS_REFKODU = ROW.Item("REF_KODU").ToString
+            VARIS_AKTARMAREF = ROW.Item("AKTARMA_REF").ToString
+            VARIS_HATREF = ROW.Item("HAT_REF").ToString
+        Next
+
+    End Sub
+
+    Private Sub AramaButtonu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AramaButtonu.Click
+        KargoListesi()
+
+    End Sub
+
+    Private Sub DataGridView1_CurrentCellChanged(sender As Object, e As EventArgs) Handles DataGridView1.CurrentCellChanged
+        On Error Resume Next
+        Temizle()
+        GECICI_REF = DataGridView1.CurrentRow.Cells("REF_KODU").Value
+        KARGO_TIPI.Text = DataGridView1.CurrentRow.Cells("KARGO_TIPI").Value
+        ODEME_TIPI.Text = DataGridView1.CurrentRow.Cells("ODEME_TIPI").Value
+
+        ATF_SERI.Text = DataGridView1.CurrentRow.Cells("ATF_SERI").Value
+        ATF_NO.Text = DataGridView1.CurrentRow.Cells("ATF_NO").Value
+        FATURA_SERI.Text = DataGridView1.CurrentRow.Cells("FATURA_SERI").Value
+        FATURA_NO.Text = DataGridView1.CurrentRow.Cells("FATURA_NO").Value
+
+        AL_UNVANI.Text = DataGridView1.CurrentRow.Cells("AL_UNVANI").Value
+        AL_ADRES.Text = DataGridView1.CurrentRow.Cells("AL_ADRES").Value
+        AL_IL.Text = DataGridView1.CurrentRow.Cells("AL_IL").Value
+        AL_ILCE.Text = DataGridView1.CurrentRow.Cells("AL_ILCE").Value
+        AL_VERGID.Text = DataGridView1.CurrentRow.Cells("AL_VERGID").Value
+        AL_VERGIN.Text = DataGridView1.CurrentRow.Cells("AL_VERGIN").Value
+
+        VARIS_BIRIM.Text = DataGridView1.CurrentRow.Cells("VARIS_SUBE").Value
+        CIKIS_BIRIM.Text = DataGridView1.CurrentRow.Cells("CIKIS_SUBE").Value
+
+        PARCA_ADET.Text = DataGridView1.CurrentRow.Cells("PARCA_ADET").Value
+        KARGO_HACMI.Text = DataGridView1.CurrentRow.Cells("KARGO_HACMI").Value
+
+        TASIMA_TUTARI.Text = Format(DataGridView1.CurrentRow.Cells("TASIMA_TUTARI").Value, "#,##0.00")
+        ISKONTO_TUTARI.Text = Format(DataGridView1.CurrentRow.Cells("ISKONTO_TUTARI").Value, "#,##0.00")
+        KDV_TUTARI.Text = Format(DataGridView1.CurrentRow.Cells("KDV_TUTARI").Value, "#,##0.00")
+        FATURA_TUTARI.Text = Format(DataGridView1.CurrentRow.Cells("FATURA_TUTARI").Value, "#,##0.00")
+
+        ATF_TARIH.Text = DataGridView1.CurrentRow.Cells("ATF_TARIH").Value
+        VADE_TARIHI.Text = DataGridView1.CurrentRow.Cells("VADE_TARIHI").Value
+        GN_UNVANI.Text = DataGridView1.CurrentRow.Cells("GN_UNVANI").Value
+        GN_ADRES.Text = DataGridView1.CurrentRow.Cells("GN_ADRES").Value
+        GN_IL.Text = DataGridView1.CurrentRow.Cells("GN_IL").Value
+        GN_ILCE.Text = DataGridView1.CurrentRow.Cells("GN_ILCE").Value
+        GN_VERGID.Text = DataGridView1.CurrentRow.Cells("GN_VERGID").Value
+        GN_VERGIN.Text = DataGridView1.CurrentRow.Cells("GN_VERGIN").Value
+        KargoHareket()
+
+    End Sub
+
+    Private Sub Yenile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yenile.Click
+        Temizle()
+        ISLEM_TARIHI.Text = BU_GUN
+        KargoListesi()
+        Birimlistesial()
+    End Sub
+End Class
