@@ -6,7 +6,7 @@ Imports System.Threading
 ''' Runs the program's forms the way a user does, on one thread (the forms' default instances belong
 ''' to the thread that made them), and answers the message boxes and dialogs they open.
 ''' </summary>
-Public Module Ui
+Friend Module Ui
 
     Private ReadOnly work As New BlockingCollection(Of Action)()
     Private ReadOnly worker As Thread = StartWorker()
