@@ -41,4 +41,9 @@ Friend Module Session
         Return Service.ReadData(sql, SaveCommand).Tables(0).Rows
     End Function
 
+    ''' <summary>Writes set-up rows that another job would make, through the program's own data service.</summary>
+    Public Sub Send(ByVal sql As String)
+        Service.SendData(sql, SaveCommand)
+    End Sub
+
 End Module
