@@ -47,16 +47,23 @@ Friend Module Ui
     ''' </summary>
     Public Function Answering(ByVal result As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim messages As New List(Of String)
+        Dim handling As New HashSet(Of Form)
         Run(Sub()
                 Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler timer.Tick, Sub()
                                            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                               If Not f.Modal OrElse Not f.Visible Then Continue For
+                                               If Not f.Modal OrElse Not f.Visible OrElse handling.Contains(f) Then Continue For
                                                If f.GetType().Name = "MessageBoxForm" Then
                                                    messages.Add(MessageText(f))
                                                    f.DialogResult = result
                                                ElseIf onDialog IsNot Nothing Then
-                                                   onDialog(f)
+                                                   ' a dialog opened from onDialog is answered by the same timer, nested
+                                                   handling.Add(f)
+                                                   Try
+                                                       onDialog(f)
+                                                   Finally
+                                                       handling.Remove(f)
+                                                   End Try
                                                    f.Close()
                                                End If
                                            Next
