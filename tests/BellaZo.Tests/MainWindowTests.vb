@@ -169,6 +169,7 @@ Public Class MainWindowJobTests
             Ui.Run(Sub() Assert.NotNull(Session.Forms.Ana_Menu.BackgroundImage))
         Finally
             inifile.Yaz("String", "ScreenMode", eski)
+            File.Delete(resim)
         End Try
     End Sub
 
