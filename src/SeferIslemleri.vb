@@ -406,6 +406,7 @@ Public Class SeferIslemleri
         SEFER_TARIHI.Text = BU_GUN
         SEFER_TIPI.SelectedIndex = 0
         SORGU_SEFERTIPI.SelectedIndex = 0
+        ARAC_PLAKA.SelectedIndex = -1
         ARAC_PLAKA.Text = ""
         ARAC_TIPI.Text = ""
         ADI_SOYADI.Text = ""
