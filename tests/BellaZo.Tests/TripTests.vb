@@ -1,0 +1,142 @@
+Imports System.Reflection
+
+''' <summary>SEFER İŞLEMLERİ (Ana_Menu → SeferIslemleri): trips, loading and unloading waybills, closing, the manifest.</summary>
+Public Class TripTests
+
+    Private Const Plate As String = "06 TRP 808"
+    Private Const UnitB As String = "808 - SEFER VARIŞ ŞUBESİ"
+    Private Shared refB As String
+
+    ' a second unit (the destination) and a vehicle, made once
+    Private Shared Sub SetUp()
+        Session.Start()
+        If refB IsNot Nothing Then Return
+        If Session.Rows("SELECT REF_KODU FROM WELVIREX_001_BIRIMLER WHERE BIRIM_KODU=▓808▓").Count = 0 Then
+            Session.Send("INSERT INTO WELVIREX_001_BIRIMLER(BIRIM_KODU,BIRIM_ADI,BIRIM_TIPI,KASA_TARIHI,ACTIVE,HAT_REF,FIRMA_REF) VALUES(▓808▓,▓SEFER VARIŞ ŞUBESİ▓,▓AKTARMA MERKEZİ▓,▓1988-08-08▓,▓1▓,▓1▓,▓1▓)")
+            Session.Send("INSERT INTO WELVIREX_001_ARACLAR(PLAKA_NO,ARAC_TIPI,YETKILI_KISI) VALUES(▓" & Plate & "▓,▓KAMYON▓,▓SEFER SÜRÜCÜSÜ▓)")
+        End If
+        refB = Session.Rows("SELECT REF_KODU FROM WELVIREX_001_BIRIMLER WHERE BIRIM_KODU=▓808▓")(0)("REF_KODU").ToString()
+    End Sub
+
+    ' an undelivered waybill of 1988 with a receiver only this test uses
+    Private Shared Function Waybill(receiver As String, zimmet As String, varis As String) As String
+        Session.Send("INSERT INTO WELVIREX_001_ATFLER(ATF_TARIH,BIRIM_REF,ATF_SERI,ATF_NO,AL_UNVANI,CIKIS_BIRIM,ZIMMET_BIRIM,VARIS_BIRIM,TESLIM_DURUMU,ACTIVE) VALUES(▓1988-08-08▓,▓1▓,▓T▓,▓808▓,▓" & receiver & "▓,▓1▓," & zimmet & ",▓" & varis & "▓,▓0▓,▓1▓)")
+        Return Session.Rows("SELECT REF_KODU FROM WELVIREX_001_ATFLER WHERE AL_UNVANI=▓" & receiver & "▓ ORDER BY REF_KODU DESC")(0)("REF_KODU").ToString()
+    End Function
+
+    ' a trip of unit 1 (or of `unit`) from unit 1 to unit B, with the waybill `atf` in it when given
+    Private Shared Function Trip(tti As String, type As String, closed As Boolean, Optional atf As String = Nothing, Optional unit As String = "1") As String
+        Session.Send("INSERT INTO WELVIREX_001_SEFEROZT(TARIH,BIRIM_REF,SEFER_TIPI,ARAC_PLAKA,ARAC_TIPI,ADI_SOYADI,TTI_NO,MUHUR_NO,CIKIS_BIRIM,VARIS_BIRIM,SEFER_DURUMU) VALUES(▓1988-08-08▓,▓" & unit & "▓,▓" & type & "▓,▓" & Plate & "▓,▓KAMYON▓,▓SEFER SÜRÜCÜSÜ▓,▓" & tti & "▓,▓M808▓,▓1▓,▓" & refB & "▓,▓" & If(closed, "1", "0") & "▓)")
+        Dim ref As String = Session.Rows("SELECT REF_KODU FROM WELVIREX_001_SEFEROZT WHERE TTI_NO=▓" & tti & "▓ ORDER BY REF_KODU DESC")(0)("REF_KODU").ToString()
+        If atf IsNot Nothing Then Session.Send("INSERT INTO WELVIREX_001_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓" & ref & "▓,▓1988-08-08▓,▓" & atf & "▓,▓1▓,▓" & refB & "▓,▓" & Plate & "▓,▓" & type & "▓)")
+        Return ref
+    End Function
+
+    ''' <summary>
+    ''' Opens SEFER İŞLEMLERİ from Ana_Menu (LinkLabel4, a modal dialog) and runs `work` on it while it is open:
+    ''' its message boxes are answered with `answer` and their texts returned; other dialogs (the report viewer) go to onDialog.
+    ''' </summary>
+    Private Shared Function OnTrips(answer As DialogResult, work As Action(Of SeferIslemleri), Optional onDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim messages As New List(Of String)
+        Dim failure As Exception = Nothing
+        Ui.Answering(answer, Sub() Session.Click(Session.Forms.Ana_Menu.LinkLabel4),
+            Sub(f)
+                Dim trips = TryCast(f, SeferIslemleri)
+                If trips Is Nothing Then Return
+                ' Ui's timer is busy while this runs: a timer of our own answers what the screen opens
+                Dim timer As New Timer With {.Interval = 50}
+                AddHandler timer.Tick, Sub()
+                                           For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                               If d Is trips OrElse Not d.Modal OrElse Not d.Visible Then Continue For
+                                               If d.GetType().Name = "MessageBoxForm" Then
+                                                   messages.Add(CStr(GetType(Ui).GetMethod("MessageText", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {d})))
+                                                   d.DialogResult = answer
+                                               Else
+                                                   If onDialog IsNot Nothing Then onDialog(d)
+                                                   d.Close()
+                                               End If
+                                           Next
+                                       End Sub
+                timer.Start()
+                Try
+                    work(trips)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    timer.Stop()
+                    timer.Dispose()
+                End Try
+            End Sub)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Return messages
+    End Function
+
+    ' a mouse click (or double click) on the row of `grid` whose `key` column holds `value`
+    Private Shared Sub ClickRow(grid As DataGridView, key As String, value As String, Optional column As String = Nothing, Optional twice As Boolean = False)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(key).Value.ToString() = value)
+        Dim cell = row.Cells(If(column, grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Name))
+        grid.CurrentCell = cell
+        Dim name As String = If(twice, "OnCellDoubleClick", "OnCellClick")
+        GetType(DataGridView).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, row.Index)})
+    End Sub
+
+    ' LİSTELE with the search text and AÇIK/KAPALI, then a click on the trip
+    Private Shared Sub SelectTrip(s As SeferIslemleri, tti As String, Optional closed As Boolean = False)
+        s.Sorgulama.Text = tti
+        s.SORGU_SEFERTIPI.SelectedIndex = If(closed, 1, 0)
+        s.Button8.PerformClick()
+        ClickRow(s.DataGridView1, "TTI_NO", tti)
+    End Sub
+
+    Private Shared Function Keys(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("REF_KODU").Value.ToString()).ToList()
+    End Function
+
+    <Fact>
+    Public Sub CreatesATripOfEachTypeWithTheVehicleAndItsDriver()
+        SetUp()
+        OnTrips(DialogResult.Yes, Sub(s)
+                                      For i As Integer = 0 To 4
+                                          s.Button6.PerformClick()
+                                          s.SEFER_TIPI.SelectedIndex = i
+                                          If i = 0 Then s.VARIS_MERKEZI.SelectedItem = UnitB
+                                          If i = 1 Then s.CIKIS_MERKEZI.SelectedItem = UnitB
+                                          s.ARAC_PLAKA.SelectedItem = Plate
+                                          s.TTI_NO.Text = "TTI808-E" & i
+                                          s.MUHUR_NO.Text = "M808-E" & i
+                                          s.Button1.PerformClick()
+                                      Next
+                                  End Sub)
+        Dim made = Session.Rows("SELECT * FROM WELVIREX_001_SEFEROZT WHERE TTI_NO LIKE ▓TTI808-E░▓ ORDER BY TTI_NO")
+        Assert.Equal({"ARAÇ YÜKLEME", "ARAÇ İNDİRME", "ŞUBE DAĞITIM", "ŞUBE ZİMMETİ", "ŞUBE ARAÇ ZİMMET"}, made.Cast(Of DataRow)().Select(Function(r) r("SEFER_TIPI").ToString()))
+        Assert.Equal({"1>" & refB, refB & ">1", "1>1", "1>1", "1>1"}, made.Cast(Of DataRow)().Select(Function(r) r("CIKIS_BIRIM").ToString() & ">" & r("VARIS_BIRIM").ToString()))
+        For Each r As DataRow In made
+            Assert.Equal({"1", Plate, "KAMYON", "SEFER SÜRÜCÜSÜ", "M808" & r("TTI_NO").ToString().Substring(6), "False"},
+                         {r("BIRIM_REF").ToString(), r("ARAC_PLAKA").ToString(), r("ARAC_TIPI").ToString(), r("ADI_SOYADI").ToString(), r("MUHUR_NO").ToString(), r("SEFER_DURUMU").ToString()})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ListsSearchesSelectsAndDeletesTheUnitsTrips()
+        SetUp()
+        Dim atf As String = Waybill("SEFER ALICI LİSTE", "▓1▓", refB)
+        Dim open As String = Trip("TTI808-L1", "ARAÇ YÜKLEME", False)
+        Dim closed As String = Trip("TTI808-L2", "ARAÇ YÜKLEME", True, atf)
+        Dim shown As New List(Of String)
+        OnTrips(DialogResult.Yes, Sub(s)
+                                      s.Sorgulama.Text = "ttı808-l"
+                                      s.Button8.PerformClick()
+                                      shown.Add(String.Join(",", Keys(s.DataGridView1)))
+                                      s.Sorgulama.Text = "TTI808-L"
+                                      s.SORGU_SEFERTIPI.SelectedIndex = 1
+                                      s.Button8.PerformClick()
+                                      shown.Add(String.Join(",", Keys(s.DataGridView1)))
+                                      SelectTrip(s, "TTI808-L1")
+                                      shown.Add(s.SEFER_TIPI.Text & "|" & s.ARAC_PLAKA.Text & "|" & s.ADI_SOYADI.Text & "|" & s.TTI_NO.Text & "|" & s.VARIS_MERKEZI.Text & "|" & Keys(s.DataGridView2).Contains(atf) & "|" & s.DataGridView3.Rows.Count)
+                                      ClickRow(s.DataGridView1, "TTI_NO", "TTI808-L1", twice:=True)
+                                  End Sub)
+        Assert.Equal({open, closed, "ARAÇ YÜKLEME|" & Plate & "|SEFER SÜRÜCÜSÜ|TTI808-L1|" & UnitB & "|True|0"}, shown)
+        Assert.Equal(0, Session.Rows("SELECT REF_KODU FROM WELVIREX_001_SEFEROZT WHERE REF_KODU=▓" & open & "▓").Count)
+    End Sub
+
+End Class
