@@ -37,34 +37,18 @@ Public Class TripTests
     ''' its message boxes are answered with `answer` and their texts returned; other dialogs (the report viewer) go to onDialog.
     ''' </summary>
     Private Shared Function OnTrips(answer As DialogResult, work As Action(Of SeferIslemleri), Optional onDialog As Action(Of Form) = Nothing) As List(Of String)
-        Dim messages As New List(Of String)
         Dim failure As Exception = Nothing
-        Ui.Answering(answer, Sub() Session.Click(Session.Forms.Ana_Menu.LinkLabel4),
+        Dim messages = Ui.Answering(answer, Sub() Session.Click(Session.Forms.Ana_Menu.LinkLabel4),
             Sub(f)
                 Dim trips = TryCast(f, SeferIslemleri)
-                If trips Is Nothing Then Return
-                ' Ui's timer is busy while this runs: a timer of our own answers what the screen opens
-                Dim timer As New Timer With {.Interval = 50}
-                AddHandler timer.Tick, Sub()
-                    For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                        If d Is trips OrElse Not d.Modal OrElse Not d.Visible Then Continue For
-                        If d.GetType().Name = "MessageBoxForm" Then
-                            messages.Add(CStr(GetType(Ui).GetMethod("MessageText", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {d})))
-                            d.DialogResult = answer
-                        Else
-                            If onDialog IsNot Nothing Then onDialog(d)
-                            d.Close()
-                        End If
-                    Next
-                End Sub
-                timer.Start()
+                If trips Is Nothing Then
+                    If onDialog IsNot Nothing Then onDialog(f)
+                    Return
+                End If
                 Try
                     work(trips)
                 Catch ex As Exception
                     failure = ex
-                Finally
-                    timer.Stop()
-                    timer.Dispose()
                 End Try
             End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)

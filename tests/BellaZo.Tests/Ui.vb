@@ -57,14 +57,17 @@ Friend Module Ui
                                                    messages.Add(MessageText(f))
                                                    f.DialogResult = result
                                                ElseIf onDialog IsNot Nothing Then
-                                                   ' a dialog opened from onDialog is answered by the same timer, nested
+                                                   ' run from the dialog's own message loop, not inside this tick, so that
+                                                   ' the timer goes on answering what onDialog opens in turn
                                                    handling.Add(f)
-                                                   Try
-                                                       onDialog(f)
-                                                   Finally
-                                                       handling.Remove(f)
-                                                   End Try
-                                                   f.Close()
+                                                   f.BeginInvoke(Sub()
+                                                                     Try
+                                                                         onDialog(f)
+                                                                     Finally
+                                                                         handling.Remove(f)
+                                                                         f.Close()
+                                                                     End Try
+                                                                 End Sub)
                                                End If
                                            Next
                                        End Sub
