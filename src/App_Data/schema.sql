@@ -107,7 +107,7 @@ CREATE TABLE welvirex_001_araclar (
   arac_modeli varchar(50),
   sase_no varchar(50),
   arac_durumu varchar(50),
-  yuk_hacmi numeric(18,2) DEFAULT 0
+  yuk_hacmi varchar(20) DEFAULT '0'
 );
 
 CREATE TABLE welvirex_001_sozlesme (
