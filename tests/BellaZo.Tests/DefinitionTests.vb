@@ -238,6 +238,20 @@ Public Class DefinitionScreenTests
         Assert.Equal("150", row("BARKOD_BEKLE"))
     End Sub
 
+    <Fact>
+    Public Sub AUserAccountIsRefusedTheDefinitionScreens()
+        Session.Start()
+        Dim role As String = USER_YETKISI, opened As Boolean = False
+        USER_YETKISI = "USER"
+        Try
+            Dim messages = Through(Session.Forms.Ana_Menu.BirimHinterlandG, Sub(f As BirimHinterland) opened = True)
+            Assert.Equal({"UYGULAMANIN BU BÖLÜMÜNE GİRİŞ İÇİN YETKİNİZ BULUNMUYOR."}, messages.Select(Function(m) m.Trim()))
+            Assert.False(opened)
+        Finally
+            USER_YETKISI = role
+        End Try
+    End Sub
+
     ' ------------------------------------------------------------------ helpers
 
     ' Clicks the menu item; once the screen it opens with ShowDialog has loaded (message boxes of its
