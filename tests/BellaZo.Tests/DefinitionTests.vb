@@ -254,57 +254,13 @@ Public Class DefinitionScreenTests
 
     ' ------------------------------------------------------------------ helpers
 
-    ' Clicks the menu item; once the screen it opens with ShowDialog has loaded (message boxes of its
-    ' Load answered first), the steps run on it with their message boxes answered Yes, then it closes.
-    ' Returns the texts of all message boxes.
+    ' Clicks the menu item; the steps run on the screen it opens with ShowDialog, with every message
+    ' box answered Yes, then it closes. Returns the texts of all message boxes.
     Friend Shared Function Through(Of T As Form)(ByVal item As ToolStripMenuItem, ByVal steps As Action(Of T)) As List(Of String)
-        Dim texts As New List(Of String)
-        Ui.Run(Sub()
-                   Dim done As Boolean = False
-                   Dim tm As New Timer() With {.Interval = 50}
-                   AddHandler tm.Tick, Sub()
-                                           If AnswerBoxes(texts) OrElse done Then Return
-                                           Dim screen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                           If screen Is Nothing Then Return
-                                           done = True
-                                           texts.AddRange(Answer(Sub() steps(screen)))
-                                           screen.Close()
-                                       End Sub
-                   tm.Start()
-                   Try
-                       item.PerformClick()
-                   Finally
-                       tm.Stop()
-                       tm.Dispose()
-                   End Try
-               End Sub)
-        Return texts
-    End Function
-
-    ' Runs steps on an open screen while a timer answers its message boxes with Yes; returns their texts.
-    Friend Shared Function Answer(ByVal steps As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim tm As New Timer() With {.Interval = 50}
-        AddHandler tm.Tick, Sub() AnswerBoxes(texts)
-        tm.Start()
-        Try
-            steps()
-        Finally
-            tm.Stop()
-            tm.Dispose()
-        End Try
-        Return texts
-    End Function
-
-    ' Answers an open message box with Yes, recording its text; False when none is open.
-    Private Shared Function AnswerBoxes(ByVal texts As List(Of String)) As Boolean
-        Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(b) b.Modal AndAlso b.Visible AndAlso b.GetType().Name = "MessageBoxForm")
-        If box Is Nothing Then Return False
-        texts.Add(String.Join(" ", box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(box))) _
-            .Where(Function(x) Not String.IsNullOrEmpty(x) AndAlso x <> box.Text)))
-        box.DialogResult = DialogResult.Yes
-        Return True
+        Return Ui.Answering(DialogResult.Yes, Sub() item.PerformClick(),
+                            Sub(f)
+                                If TypeOf f Is T Then steps(CType(f, T))
+                            End Sub)
     End Function
 
     ' Clicks a button by name (most screens' Button1 is Private).

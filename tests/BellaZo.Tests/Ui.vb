@@ -51,12 +51,17 @@ Friend Module Ui
         Run(Sub()
                 Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler timer.Tick, Sub()
-                                           For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                               If Not f.Modal OrElse Not f.Visible OrElse handling.Contains(f) Then Continue For
-                                               If f.GetType().Name = "MessageBoxForm" Then
-                                                   messages.Add(MessageText(f))
-                                                   f.DialogResult = result
-                                               ElseIf onDialog IsNot Nothing Then
+                                           Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToArray()
+                                           Dim boxes = open.Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+                                           For Each box As Form In boxes
+                                               messages.Add(MessageText(box))
+                                               box.DialogResult = result
+                                           Next
+                                           ' a dialog is handed on only once its Load's message boxes are answered
+                                           If boxes.Length > 0 Then Return
+                                           For Each f As Form In open
+                                               If handling.Contains(f) Then Continue For
+                                               If onDialog IsNot Nothing Then
                                                    ' run from the dialog's own message loop, not inside this tick, so that
                                                    ' the timer goes on answering what onDialog opens in turn
                                                    handling.Add(f)
