@@ -74,36 +74,14 @@ Public Class FinanceTests
 
     ''' <summary>
     ''' Opens FİNANS YÖNETİMİ from Ana_Menu and clicks the tile; every form that then opens (the screen,
-    ''' a picker, the report viewer) goes once to onScreen and is closed after it, and message boxes are
-    ''' answered with Yes. Ui.Answering can't do this: Mono never re-enters a busy Timer's Tick, so a
-    ''' dialog opened from onDialog would wait forever. Here each handled form gets a fresh timer.
+    ''' a picker, the report viewer) goes to onScreen and is closed after it, and message boxes are
+    ''' answered with Yes.
     ''' </summary>
     Private Shared Function FromMenu(ByVal tile As Func(Of Finans_Yonetimi_Menu, LinkLabel), ByVal onScreen As Action(Of Form)) As List(Of String)
-        Dim messages As New List(Of String), seen As New HashSet(Of Form), watch As Action(Of Action) = Nothing
-        watch = Sub(inner)
-                    Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
-                    AddHandler timer.Tick, Sub()
-                                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                                   If Not f.Modal OrElse Not f.Visible OrElse Not seen.Add(f) Then Continue For
-                                                   If f.GetType().Name = "MessageBoxForm" Then
-                                                       messages.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f))).Where(Function(t) Not String.IsNullOrEmpty(t) AndAlso t <> f.Text)))
-                                                       f.DialogResult = DialogResult.Yes
-                                                   Else
-                                                       watch(Sub() If TypeOf f Is Finans_Yonetimi_Menu Then Session.Click(tile(CType(f, Finans_Yonetimi_Menu))) Else onScreen(f))
-                                                       f.Close()
-                                                   End If
-                                               Next
-                                           End Sub
-                    timer.Start()
-                    Try
-                        inner()
-                    Finally
-                        timer.Stop()
-                        timer.Dispose()
-                    End Try
-                End Sub
-        Ui.Run(Sub() watch(Sub() Session.Click(Session.Forms.Ana_Menu.LinkLabel1)))
-        Return messages
+        Return Ui.Answering(DialogResult.Yes, Sub() Session.Click(Session.Forms.Ana_Menu.LinkLabel1),
+                            Sub(f)
+                                If TypeOf f Is Finans_Yonetimi_Menu Then Session.Click(tile(CType(f, Finans_Yonetimi_Menu))) Else onScreen(f)
+                            End Sub)
     End Function
 
     ''' <summary>Chooses an item in a menu-strip combo that the form keeps Private.</summary>
