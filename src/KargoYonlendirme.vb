@@ -123,9 +123,7 @@ Public Class KargoYonlendirme
     End Sub
 
     Sub IslemBaslat()
-        If GECICI_REF = "" Then
-            MsgBox("YÖNLENDİRİLECEK KARGO SEÇMEDİNİZ!", MsgBoxStyle.Critical, "WELVIREX YAZILIM")
-        ElseIf BIRIM_LISTESI.SelectedIndex <= -1 Then
+        If BIRIM_LISTESI.SelectedIndex <= -1 Then
             MsgBox("YÖNLENDİRİLECEK BİRİM SEÇMEDİNİZ!", MsgBoxStyle.Critical, "WELVIREX YAZILIM")
         Else
             Try
