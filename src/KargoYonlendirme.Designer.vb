@@ -84,7 +84,7 @@ Partial Class KargoYonlendirme
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.BIRIM_LISTESI = New System.Windows.Forms.ComboBox
         Me.Button3 = New System.Windows.Forms.Button
-        Me.ISLEM_TARIHI = New System.Windows.Forms.DateTimePicker
+        Me.ISLEM_TARIHI = New BellaZo.DateTimePicker
         Me.Label30 = New System.Windows.Forms.Label
         Me.YONLENDIRME_NEDENI = New System.Windows.Forms.ComboBox
         Me.Label10 = New System.Windows.Forms.Label
@@ -1105,7 +1105,7 @@ Partial Class KargoYonlendirme
     Friend WithEvents YONLENDIRME_NEDENI As System.Windows.Forms.ComboBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents ISLEM_TARIHI As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ISLEM_TARIHI As BellaZo.DateTimePicker
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents BIRIM_LISTESI As System.Windows.Forms.ComboBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
