@@ -263,7 +263,7 @@ Public Class MovementTests
         Next
     End Sub
 
-    ''' <summary>Picks the first branch other than the acting unit in the screen's branch list.</summary>
+    ''' <summary>Picks the test branch "977 - MVT7 SUBE" in the screen's branch list, as the user does.</summary>
     Private Sub Choose(ByVal list As ComboBox)
         For i = 0 To list.Items.Count - 1
             If list.Items(i).ToString.StartsWith("977 - ") Then list.SelectedIndex = i
