@@ -292,65 +292,34 @@ Public Class MovementTests
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
 
-    ' Mono's Forms timer does not fire again while its own Tick runs, so Ui's timer cannot answer what
-    ' a dialog opens from inside a dialog: every step below that may open a modal form runs with a
-    ' timer of its own (Modal), which answers message boxes with Yes and hands other forms to onDialog.
-    Private said As New List(Of String)
-    Private ReadOnly inHand As New HashSet(Of Form)
-    Private failure As Exception
+    ' What the screen's next Press opens (a picker, the report viewer) goes to this handler.
+    Private current As Action(Of Form)
 
     ''' <summary>Opens HareketYonetimi_Menu from Ana_Menu's MenuLogo1 (MouseClick), clicks the tile and hands the screen to work. Returns the messages shown.</summary>
     Private Function FromMenu(ByVal tile As String, ByVal work As Action(Of Form)) As List(Of String)
         Session.Start()
-        said = New List(Of String) : failure = Nothing
-        Ui.Answering(DialogResult.Yes, Sub() Raise(Forms.Ana_Menu.MenuLogo1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)),
-                     Sub(menu)
-                         inHand.Add(menu)
-                         Modal(Sub() Session.Click(Find(menu, tile)), work)
-                         inHand.Remove(menu)
-                     End Sub)
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
-        Return said
+        Dim screen As Form = Nothing
+        Return Ui.Answering(DialogResult.Yes, Sub() Raise(Forms.Ana_Menu.MenuLogo1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)),
+                            Sub(f)
+                                If TypeOf f Is HareketYonetimi_Menu Then
+                                    Session.Click(Find(f, tile))
+                                ElseIf screen Is Nothing Then
+                                    screen = f
+                                    work(f)
+                                ElseIf current IsNot Nothing Then
+                                    current(f)
+                                End If
+                            End Sub)
     End Function
 
-    ''' <summary>Clicks a button or menu item of the screen (late bound PerformClick).</summary>
+    ''' <summary>Clicks a button or menu item of the screen (late bound PerformClick); a dialog it opens goes to onDialog.</summary>
     Private Sub Press(ByVal target As Object, Optional ByVal onDialog As Action(Of Form) = Nothing)
-        Modal(Sub() target.PerformClick(), onDialog)
-    End Sub
-
-    Private Sub Modal(ByVal action As Action, ByVal onDialog As Action(Of Form))
-        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If Not f.Modal OrElse Not f.Visible OrElse inHand.Contains(f) Then Continue For
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           said.Add(MessageText(f))
-                                           f.DialogResult = DialogResult.Yes
-                                           Continue For
-                                       End If
-                                       inHand.Add(f)
-                                       Try
-                                           If onDialog IsNot Nothing Then onDialog(f)
-                                       Catch ex As Exception
-                                           If failure Is Nothing Then failure = ex
-                                       End Try
-                                       f.Close()
-                                       inHand.Remove(f)
-                                   Next
-                               End Sub
-        timer.Start()
+        current = onDialog
         Try
-            action()
+            target.PerformClick()
         Finally
-            timer.Stop()
-            timer.Dispose()
+            current = Nothing
         End Try
     End Sub
-
-    Private Function MessageText(ByVal box As Form) As String
-        Return String.Join(" ", box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(box))) _
-            .Where(Function(s) Not String.IsNullOrEmpty(s) AndAlso s <> box.Text))
-    End Function
 
 End Class

@@ -48,6 +48,7 @@ Friend Module Ui
     Public Function Answering(ByVal result As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim messages As New List(Of String)
         Dim handling As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Run(Sub()
                 Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler timer.Tick, Sub()
@@ -68,6 +69,8 @@ Friend Module Ui
                                                    f.BeginInvoke(Sub()
                                                                      Try
                                                                          onDialog(f)
+                                                                     Catch ex As Exception
+                                                                         If failure Is Nothing Then failure = ex
                                                                      Finally
                                                                          handling.Remove(f)
                                                                          f.Close()
@@ -83,6 +86,7 @@ Friend Module Ui
                     timer.Stop()
                     timer.Dispose()
                 End Try
+                If failure IsNot Nothing Then Throw failure
             End Sub)
         Return messages
     End Function
