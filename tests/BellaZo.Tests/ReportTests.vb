@@ -159,7 +159,7 @@ Public Class ReportMenuTests
                                 Dim units = Item(Of ToolStripComboBox)(report, "BIRIM_LISTESI")
                                 Dim types = If(report.GetType().GetProperty("RAPOR_TIPI", BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing, "-", Item(Of ToolStripComboBox)(report, "RAPOR_TIPI").Text)
                                 opened.Add(report.Name)
-                                opened.Add(units.Text & "|" & String.Join("|", units.Items.Cast(Of String)()) & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(report, "BASLA_TARIH").Value.Date.Equals(Date.Today))
+                                opened.Add(units.Text & "|" & String.Join("|", units.Items.Cast(Of String)()) & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(report, "BASLA_TARIH").Value.Date.Equals(Date.Parse(BU_GUN).Date))
                             End Sub))
                     End If
                 End Sub)
