@@ -31,35 +31,6 @@ Friend NotInheritable Class ReportSteps
         GetType(ToolStripComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>
-    ''' Inside Ui's onDialog (whose timer is busy until it returns): runs an action that opens a modal form, with
-    ''' a timer of its own that hands each new modal form to onDialog and closes it, and answers message boxes with OK.
-    ''' </summary>
-    Public Shared Function Nested(ByVal action As Action, ByVal onDialog As Action(Of Form)) As List(Of String)
-        Dim messages As New List(Of String)
-        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If Not f.Modal OrElse Not f.Visible OrElse Not seen.Add(f) Then Continue For
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           messages.Add(f.Text)
-                                           f.DialogResult = DialogResult.OK
-                                       Else
-                                           onDialog(f)
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-        Return messages
-    End Function
-
     ''' <summary>A control or tool strip item of a report form, by its name (the report forms share their names).</summary>
     Public Shared Function Item(Of T)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form), T)
@@ -154,13 +125,12 @@ Public Class ReportMenuTests
                 Sub(f)
                     If TypeOf f Is RaporYonetimi_Menu Then
                         opened.Add("menu")
-                        opened.AddRange(Nested(Sub() Session.Click(tile.Value(CType(f, RaporYonetimi_Menu))),
-                            Sub(report)
-                                Dim units = Item(Of ToolStripComboBox)(report, "BIRIM_LISTESI")
-                                Dim types = If(report.GetType().GetProperty("RAPOR_TIPI", BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing, "-", Item(Of ToolStripComboBox)(report, "RAPOR_TIPI").Text)
-                                opened.Add(report.Name)
-                                opened.Add(units.Text & "|" & String.Join("|", units.Items.Cast(Of String)()) & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(report, "BASLA_TARIH").Value.Date.Equals(Date.Parse(BU_GUN).Date))
-                            End Sub))
+                        Session.Click(tile.Value(CType(f, RaporYonetimi_Menu)))
+                    Else
+                        Dim units = Item(Of ToolStripComboBox)(f, "BIRIM_LISTESI")
+                        Dim types = If(f.GetType().GetProperty("RAPOR_TIPI", BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing, "-", Item(Of ToolStripComboBox)(f, "RAPOR_TIPI").Text)
+                        opened.Add(f.Name)
+                        opened.Add(units.Text & "|" & String.Join("|", units.Items.Cast(Of String)()) & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(f, "BASLA_TARIH").Value.Date.Equals(Date.Parse(BU_GUN).Date))
                     End If
                 End Sub)
             Assert.Empty(messages)
