@@ -119,7 +119,7 @@ Partial Public Class FaturaGirisi
                 RaporSource.Load("Reports\AtfYazdirma.rpt")
                 RaporSource.SetDataSource(SonFaturaSet.Tables(0))
 
-                doctoprint.PrinterSettings.PrinterName = FATURA_YAZICISI
+                doctoprint.PrinterSettings.PrinterName = ATF_YAZICISI
                 For i As Integer = 0 To (doctoprint.PrinterSettings.PaperSizes.Count - 1)
                     If doctoprint.PrinterSettings.PaperSizes(i).PaperName = "ATF" Then
                         rawKind = doctoprint.PrinterSettings.PaperSizes(i).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(doctoprint.PrinterSettings.PaperSizes(i))
