@@ -104,12 +104,14 @@ Partial Public Class FaturaGirisi
                 RaporSource.SetDataSource(SonFaturaSet.Tables(0))
 
                 doctoprint.PrinterSettings.PrinterName = FATURA_YAZICISI
+                If doctoprint.PrinterSettings.IsValid Then ' paper sizes exist only on an installed printer
                 For i As Integer = 0 To (doctoprint.PrinterSettings.PaperSizes.Count - 1)
                     If doctoprint.PrinterSettings.PaperSizes(i).PaperName = "FATURA" Then
                         rawKind = doctoprint.PrinterSettings.PaperSizes(i).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(doctoprint.PrinterSettings.PaperSizes(i))
                         Exit For
                     End If
                 Next
+                End If
                 RaporSource.PrintOptions.PaperSize = CType(rawKind, CrystalDecisions.Shared.PaperSize)
                 RaporSource.PrintToPrinter(1, False, 1, 1)
             End If
@@ -120,12 +122,14 @@ Partial Public Class FaturaGirisi
                 RaporSource.SetDataSource(SonFaturaSet.Tables(0))
 
                 doctoprint.PrinterSettings.PrinterName = ATF_YAZICISI
+                If doctoprint.PrinterSettings.IsValid Then ' paper sizes exist only on an installed printer
                 For i As Integer = 0 To (doctoprint.PrinterSettings.PaperSizes.Count - 1)
                     If doctoprint.PrinterSettings.PaperSizes(i).PaperName = "ATF" Then
                         rawKind = doctoprint.PrinterSettings.PaperSizes(i).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(doctoprint.PrinterSettings.PaperSizes(i))
                         Exit For
                     End If
                 Next
+                End If
                 RaporSource.PrintOptions.PaperSize = CType(rawKind, CrystalDecisions.Shared.PaperSize)
                 RaporSource.PrintToPrinter(1, False, 1, 1)
             End If
