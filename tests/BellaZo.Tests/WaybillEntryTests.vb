@@ -282,6 +282,7 @@ Public Class WaybillEntryTests
 
         Public Sub New()
             IO.File.Delete(file)
+            IO.File.Delete(port)
             socat = Process.Start("socat", "-u pty,raw,echo=0,link=" & port & " open:" & file & ",creat,append")
             Do Until Directory.EnumerateFileSystemEntries(Path.GetDirectoryName(port), Path.GetFileName(port)).Any()
                 Threading.Thread.Sleep(50)
@@ -298,6 +299,8 @@ Public Class WaybillEntryTests
         Public Sub Dispose() Implements IDisposable.Dispose
             socat.Kill()
             socat.WaitForExit()
+            IO.File.Delete(port)
+            IO.File.Delete(file)
         End Sub
     End Class
 
