@@ -14,21 +14,24 @@ Public Class WaybillEntryTests
     <Fact>
     Public Sub KaydetFromTheMenuSavesTheWaybillAdvancesTheNumbersPrintsAndSendsOneLabelPerPiece()
         Dim before = Numbers()
-        Dim messages As New List(Of String)
+        Dim messages As List(Of String) = Nothing
         Dim varis As String = Nothing
         Dim printed, labels As String
         Using printer As New LabelPrinter()
             printed = Printing(Sub() OnUnit(Sub()
-                Ui.Answering(DialogResult.Yes, Sub() MouseClick(Session.Forms.Ana_Menu.MenuLogo1),
-                    Sub(menu) Answer(Sub() Session.Click(CType(menu, HareketYonetimi_Menu).MenuLogo1),
-                        Sub(f)
+                messages = Ui.Answering(DialogResult.Yes, Sub() MouseClick(Session.Forms.Ana_Menu.MenuLogo1),
+                    Sub(f)
+                        If TypeOf f Is HareketYonetimi_Menu Then
+                            Session.Click(CType(f, HareketYonetimi_Menu).MenuLogo1)
+                        ElseIf TypeOf f Is FaturaGirisi Then
                             Dim g = CType(f, FaturaGirisi)
                             Fill(g, "WAYBILL MENU ALICI", "2")
                             g.ODEME_TIPI.SelectedItem = "ÜCRET ALICIDAN"
                             g.ATF_DURUMU.Checked = True
                             varis = g.VARIS_BIRIM.Text
-                            Answer(Sub() g.Button_Kaydetme.PerformClick(), Nothing, messages)
-                        End Sub, messages))
+                            g.Button_Kaydetme.PerformClick()
+                        End If
+                    End Sub)
                 Ui.Run(Sub() Session.Forms.FaturaGirisi.Dispose())
             End Sub))
             labels = printer.Received
@@ -307,36 +310,6 @@ Public Class WaybillEntryTests
     ''' <summary>Raises MouseClick on a control (Ana_Menu's tiles are wired to it).</summary>
     Private Shared Sub MouseClick(ByVal target As Control)
         GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
-    End Sub
-
-    ''' <summary>
-    ''' Ui.Answering for the forms' thread inside a dialog handler: Mono does not fire a timer again while its Tick runs,
-    ''' so each dialog level needs a timer of its own. Answers new message boxes with Yes (texts into messages),
-    ''' hands each other new modal form to onDialog and closes it.
-    ''' </summary>
-    Private Shared Sub Answer(ByVal action As Action, ByVal onDialog As Action(Of Form), ByVal messages As List(Of String))
-        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New Timer() With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If seen.Contains(f) OrElse Not f.Modal OrElse Not f.Visible Then Continue For
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           messages.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f))).Where(Function(s) Not String.IsNullOrEmpty(s) AndAlso s <> f.Text)))
-                                           f.DialogResult = DialogResult.Yes
-                                       ElseIf onDialog IsNot Nothing Then
-                                           seen.Add(f)
-                                           onDialog(f)
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
     End Sub
 
 End Class
