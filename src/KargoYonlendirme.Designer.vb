@@ -67,8 +67,8 @@ Partial Class KargoYonlendirme
         Me.FATURA_NO = New System.Windows.Forms.TextBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
-        Me.VADE_TARIHI = New System.Windows.Forms.DateTimePicker
-        Me.ATF_TARIH = New System.Windows.Forms.DateTimePicker
+        Me.VADE_TARIHI = New BellaZo.DateTimePicker
+        Me.ATF_TARIH = New BellaZo.DateTimePicker
         Me.Label6 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Panel5 = New System.Windows.Forms.Panel
@@ -1082,8 +1082,8 @@ Partial Class KargoYonlendirme
     Friend WithEvents FATURA_NO As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents VADE_TARIHI As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ATF_TARIH As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VADE_TARIHI As BellaZo.DateTimePicker
+    Friend WithEvents ATF_TARIH As BellaZo.DateTimePicker
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel

@@ -1,12 +1,8 @@
 Public Class KasaFisi
 
-    ''' <summary>
-    ''' The date defaults to BU_GUN (set by AnaGiris). It goes in through Value, not Text: Mono's
-    ''' DateTimePicker parses Text exactly in its own format, and BU_GUN also carries the time.
-    ''' </summary>
     Private Sub KasaFisi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If FIS_TIPI.SelectedIndex = -1 Then FIS_TIPI.SelectedIndex = 0
-        If IsDate(BU_GUN) Then ISLEM_TARIHI.Value = CDate(BU_GUN)
+        ISLEM_TARIHI.Text = BU_GUN
     End Sub
 
     ''' <summary>

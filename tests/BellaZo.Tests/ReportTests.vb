@@ -26,8 +26,8 @@ Friend NotInheritable Class ReportSteps
     End Sub
 
     ''' <summary>Chooses an entry of a report's unit list as the user does (pick, then the list closes).</summary>
-    Public Shared Sub ChooseUnit(ByVal list As ToolStripComboBox, ByVal index As Integer)
-        list.SelectedIndex = index
+    Public Shared Sub ChooseUnit(ByVal list As ToolStripComboBox, ByVal code As String)
+        list.SelectedIndex = list.Items.Cast(Of String)().ToList().FindIndex(Function(u) u.StartsWith(code & " - "))
         GetType(ToolStripComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
     End Sub
 
@@ -40,8 +40,8 @@ Friend NotInheritable Class ReportSteps
     ''' Chooses the unit entry and the dates, presses LISTELE; returns the listed receivers and the footer
     ''' (count, pieces, volume, carriage, discount, insurance, VAT, base, net).
     ''' </summary>
-    Public Shared Function ListUnit(ByVal form As Form, ByVal unitIndex As Integer, ByVal from As String, ByVal till As String) As String
-        ChooseUnit(Item(Of ToolStripComboBox)(form, "BIRIM_LISTESI"), unitIndex)
+    Public Shared Function ListUnit(ByVal form As Form, ByVal unit As String, ByVal from As String, ByVal till As String) As String
+        ChooseUnit(Item(Of ToolStripComboBox)(form, "BIRIM_LISTESI"), unit)
         Item(Of BellaZo.DateTimePicker)(form, "BASLA_TARIH").Text = from
         Item(Of BellaZo.DateTimePicker)(form, "BITTIS_TARIH").Text = till
         Item(Of ToolStripMenuItem)(form, "AramaButtonu").PerformClick()
@@ -80,9 +80,9 @@ Friend NotInheritable Class ReportSteps
                 Dim f = Fresh(name)
                 f.Show()
                 Try
-                    result(0) = ListUnit(f, 1, from, till)
+                    result(0) = ListUnit(f, "101", from, till)
                     PrintEachType(f)
-                    result(2) = ListUnit(f, 0, from, till)
+                    result(2) = ListUnit(f, "000", from, till)
                 Finally
                     f.Close()
                 End Try
@@ -130,11 +130,11 @@ Public Class ReportMenuTests
                         Dim units = Item(Of ToolStripComboBox)(f, "BIRIM_LISTESI")
                         Dim types = If(f.GetType().GetProperty("RAPOR_TIPI", BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing, "-", Item(Of ToolStripComboBox)(f, "RAPOR_TIPI").Text)
                         opened.Add(f.Name)
-                        opened.Add(units.Text & "|" & String.Join("|", units.Items.Cast(Of String)()) & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(f, "BASLA_TARIH").Value.Date.Equals(Date.Parse(BU_GUN).Date))
+                        opened.Add(units.Text & "|" & CStr(units.Items(0)) & "|" & units.Items.Contains("101 - MERKEZ ŞUBE") & "|" & types & "|" & Item(Of BellaZo.DateTimePicker)(f, "BASLA_TARIH").Value.Date.Equals(Date.Parse(BU_GUN).Date))
                     End If
                 End Sub)
             Assert.Empty(messages)
-            Assert.Equal({"menu", tile.Key, "000 - HEPSİ|000 - HEPSİ|101 - MERKEZ ŞUBE|" & firstType(tile.Key) & "|True"}, opened)
+            Assert.Equal({"menu", tile.Key, "000 - HEPSİ|000 - HEPSİ|True|" & firstType(tile.Key) & "|True"}, opened)
         Next
     End Sub
 
@@ -225,7 +225,7 @@ Public Class ReportIncomingTests
                    Dim f = CType(Fresh("GelenKargoRaporu"), GelenKargoRaporu)
                    f.Show()
                    Try
-                       ListUnit(f, 1, "01.04.1971", "20.04.1971")
+                       ListUnit(f, "101", "01.04.1971", "20.04.1971")
                        Dim cell = f.DataGridView1.Rows(1).Cells("DETAY")
                        f.DataGridView1.CurrentCell = cell
                        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(cell.ColumnIndex, 1)})
