@@ -268,11 +268,6 @@ Public Class DefinitionScreenTests
         CType(f.Controls.Find(name, True)(0), Button).PerformClick()
     End Sub
 
-    ' Raises a control's protected On... event method, as the mouse or keyboard does.
-    Friend Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
     ' Makes the grid row whose column holds the value current and clicks it with the given event.
     Friend Shared Sub Pick(ByVal grid As DataGridView, ByVal method As String, ByVal column As String, ByVal value As String)
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(column).Value.ToString()) = value)

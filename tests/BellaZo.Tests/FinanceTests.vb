@@ -115,8 +115,7 @@ Public Class FinanceTests
                                         g.ScanButton.PerformClick()
                                         Assert.Equal(1, g.DataGridView1.Rows.Count) ' only the account of this FIS_TIPI
                                         g.DataGridView1.CurrentCell = g.DataGridView1.Rows(0).Cells("HESAP_ADI")
-                                        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic) _
-                                            .Invoke(g.DataGridView1, {New DataGridViewCellEventArgs(g.DataGridView1.CurrentCell.ColumnIndex, 0)})
+                                        Session.Raise(g.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(g.DataGridView1.CurrentCell.ColumnIndex, 0))
                                     End If
                                 End Sub)
         Assert.Equal({"KASA FİŞİ KAYIT EDİLDİ"}, messages)

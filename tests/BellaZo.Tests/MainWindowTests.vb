@@ -99,7 +99,7 @@ Public Class MainWindowJobTests
                        savedText = combo.Text
                        Session.Forms.Ana_Menu.BirimSeciniz()
                        combo.SelectedItem = "945 - ANAPENCERE AKTARMA"
-                       GetType(ToolStripComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(combo, {EventArgs.Empty})
+                       Session.Raise(combo, "OnDropDownClosed", EventArgs.Empty)
                    End Sub)
             Assert.Equal(yeniRef, SECILEN_BIRIMREF)
             Assert.Equal("AKTARMA MERKEZİ", SECILEN_BIRIMTIP)

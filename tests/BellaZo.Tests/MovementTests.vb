@@ -288,10 +288,6 @@ Public Class MovementTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
-    Private Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
-    End Sub
-
     ' What the screen's next Press opens (a picker, the report viewer) goes to this handler.
     Private current As Action(Of Form)
 

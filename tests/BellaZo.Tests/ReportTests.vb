@@ -28,7 +28,7 @@ Friend NotInheritable Class ReportSteps
     ''' <summary>Chooses an entry of a report's unit list as the user does (pick, then the list closes).</summary>
     Public Shared Sub ChooseUnit(ByVal list As ToolStripComboBox, ByVal code As String)
         list.SelectedIndex = list.Items.Cast(Of String)().ToList().FindIndex(Function(u) u.StartsWith(code & " - "))
-        GetType(ToolStripComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
+        Session.Raise(list, "OnDropDownClosed", EventArgs.Empty)
     End Sub
 
     ''' <summary>A control or tool strip item of a report form, by its name (the report forms share their names).</summary>
@@ -228,7 +228,7 @@ Public Class ReportIncomingTests
                        ListUnit(f, "101", "01.04.1971", "20.04.1971")
                        Dim cell = f.DataGridView1.Rows(1).Cells("DETAY")
                        f.DataGridView1.CurrentCell = cell
-                       GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(cell.ColumnIndex, 1)})
+                       Session.Raise(f.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 1))
                        detail = f.DetayPanel.Visible & " " & f.AL_UNVANI.Text & " " & f.FATURA_TUTARI.Text & " " &
                                 String.Join(",", f.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("SEFER_TIPI").Value & ":" & r.Cells("KISA_ACIKLAMA").Value))
                    Finally

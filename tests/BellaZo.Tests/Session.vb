@@ -33,7 +33,12 @@ Friend Module Session
 
     ''' <summary>Clicks a control that has no PerformClick (a LinkLabel tile, a label), as the mouse does.</summary>
     Public Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's protected On... event method, as the mouse or keyboard does.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
     ''' <summary>Reads rows from the program's database through the program's own data service.</summary>

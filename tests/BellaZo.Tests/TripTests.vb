@@ -61,7 +61,7 @@ Public Class TripTests
         Dim cell = row.Cells(If(column, grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Name))
         grid.CurrentCell = cell
         Dim name As String = If(twice, "OnCellDoubleClick", "OnCellClick")
-        GetType(DataGridView).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, row.Index)})
+        Session.Raise(grid, name, New DataGridViewCellEventArgs(cell.ColumnIndex, row.Index))
     End Sub
 
     ' LİSTELE with the search text and AÇIK/KAPALI, then a click on the trip

@@ -243,7 +243,7 @@ Public Class WaybillEntryTests
         g.AL_UNVANI.Text = receiver
         g.Button_Listeleme.PerformClick()
         g.DataGridView1.CurrentCell = g.DataGridView1.Rows(0).Cells("AL_UNVANI")
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g.DataGridView1, {New DataGridViewCellEventArgs(g.DataGridView1.CurrentCell.ColumnIndex, 0)})
+        Session.Raise(g.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(g.DataGridView1.CurrentCell.ColumnIndex, 0))
         CType(GetType(FaturaGirisi).GetProperty("Yapilacak_Islem", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(g), ToolStripComboBox).SelectedItem = islem
         g.IslemDevam.PerformClick()
     End Sub
@@ -251,7 +251,7 @@ Public Class WaybillEntryTests
     Private Shared Sub DoubleClickRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(column).Value.ToString() = value)
         grid.CurrentCell = row.Cells(column)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(row.Cells(column).ColumnIndex, row.Index)})
+        Session.Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(row.Cells(column).ColumnIndex, row.Index))
     End Sub
 
     ''' <summary>This class's unit's next ATF and invoice numbers.</summary>
@@ -309,7 +309,7 @@ Public Class WaybillEntryTests
 
     ''' <summary>Raises MouseClick on a control (Ana_Menu's tiles are wired to it).</summary>
     Private Shared Sub MouseClick(ByVal target As Control)
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+        Session.Raise(target, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
 End Class
