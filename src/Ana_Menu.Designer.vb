@@ -55,10 +55,10 @@ Partial Class Ana_Menu
         Me.AramaButtonu1 = New System.Windows.Forms.ToolStripButton()
         Me.Zaman = New System.Windows.Forms.ToolStripLabel()
         Me.Reklam_Bant = New System.Windows.Forms.Label()
-        Me.MenuLogo1 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel4 = New System.Windows.Forms.LinkLabel()
+        Me.MenuLogo1 = New BellaZo.LinkLabel()
+        Me.LinkLabel1 = New BellaZo.LinkLabel()
+        Me.LinkLabel2 = New BellaZo.LinkLabel()
+        Me.LinkLabel4 = New BellaZo.LinkLabel()
         Me.OpenFile = New System.Windows.Forms.OpenFileDialog()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -527,10 +527,10 @@ Partial Class Ana_Menu
     Friend WithEvents AramaButtonu1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Zaman As System.Windows.Forms.ToolStripLabel
     Friend WithEvents Reklam_Bant As System.Windows.Forms.Label
-    Friend WithEvents MenuLogo1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents MenuLogo1 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel1 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel2 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel4 As BellaZo.LinkLabel
     Friend WithEvents ÇALIŞMADÖNEMİSEÇToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BAKIMİŞLEMLERİToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

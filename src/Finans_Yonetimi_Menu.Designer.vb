@@ -23,11 +23,11 @@ Partial Class Finans_Yonetimi_Menu
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Finans_Yonetimi_Menu))
-        Me.KasaFisiLink = New System.Windows.Forms.LinkLabel()
-        Me.KasaIslemleriOnayLink = New System.Windows.Forms.LinkLabel()
-        Me.GunlukKasaBulteniLink = New System.Windows.Forms.LinkLabel()
-        Me.KasaOzetRaporuLink = New System.Windows.Forms.LinkLabel()
-        Me.KasaGirisRaporuLink = New System.Windows.Forms.LinkLabel()
+        Me.KasaFisiLink = New BellaZo.LinkLabel()
+        Me.KasaIslemleriOnayLink = New BellaZo.LinkLabel()
+        Me.GunlukKasaBulteniLink = New BellaZo.LinkLabel()
+        Me.KasaOzetRaporuLink = New BellaZo.LinkLabel()
+        Me.KasaGirisRaporuLink = New BellaZo.LinkLabel()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1.SuspendLayout()
@@ -176,11 +176,11 @@ Partial Class Finans_Yonetimi_Menu
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents KasaFisiLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents KasaIslemleriOnayLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents GunlukKasaBulteniLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents KasaOzetRaporuLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents KasaGirisRaporuLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents KasaFisiLink As BellaZo.LinkLabel
+    Friend WithEvents KasaIslemleriOnayLink As BellaZo.LinkLabel
+    Friend WithEvents GunlukKasaBulteniLink As BellaZo.LinkLabel
+    Friend WithEvents KasaOzetRaporuLink As BellaZo.LinkLabel
+    Friend WithEvents KasaGirisRaporuLink As BellaZo.LinkLabel
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 End Class

@@ -23,14 +23,14 @@ Partial Class HareketYonetimi_Menu
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HareketYonetimi_Menu))
-        Me.LinkLabel8 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel7 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel6 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel5 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel4 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
-        Me.MenuLogo1 = New System.Windows.Forms.LinkLabel()
+        Me.LinkLabel8 = New BellaZo.LinkLabel()
+        Me.LinkLabel7 = New BellaZo.LinkLabel()
+        Me.LinkLabel6 = New BellaZo.LinkLabel()
+        Me.LinkLabel5 = New BellaZo.LinkLabel()
+        Me.LinkLabel4 = New BellaZo.LinkLabel()
+        Me.LinkLabel2 = New BellaZo.LinkLabel()
+        Me.LinkLabel1 = New BellaZo.LinkLabel()
+        Me.MenuLogo1 = New BellaZo.LinkLabel()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1.SuspendLayout()
@@ -242,14 +242,14 @@ Partial Class HareketYonetimi_Menu
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents MenuLogo1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel6 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel7 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents MenuLogo1 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel1 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel2 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel4 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel5 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel6 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel7 As BellaZo.LinkLabel
+    Friend WithEvents LinkLabel8 As BellaZo.LinkLabel
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 End Class

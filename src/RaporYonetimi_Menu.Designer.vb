@@ -23,11 +23,11 @@ Partial Class RaporYonetimi_Menu
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RaporYonetimi_Menu))
-        Me.CikanKargoListesiLink = New System.Windows.Forms.LinkLabel()
-        Me.GidenKargoRaporuLink = New System.Windows.Forms.LinkLabel()
-        Me.CiroAnalizRaporuLink = New System.Windows.Forms.LinkLabel()
-        Me.GelenKargoRaporuLink = New System.Windows.Forms.LinkLabel()
-        Me.GunlukTahsilatRaporuLink = New System.Windows.Forms.LinkLabel()
+        Me.CikanKargoListesiLink = New BellaZo.LinkLabel()
+        Me.GidenKargoRaporuLink = New BellaZo.LinkLabel()
+        Me.CiroAnalizRaporuLink = New BellaZo.LinkLabel()
+        Me.GelenKargoRaporuLink = New BellaZo.LinkLabel()
+        Me.GunlukTahsilatRaporuLink = New BellaZo.LinkLabel()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel1.SuspendLayout()
@@ -176,11 +176,11 @@ Partial Class RaporYonetimi_Menu
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents CikanKargoListesiLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents GidenKargoRaporuLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents CiroAnalizRaporuLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents GelenKargoRaporuLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents GunlukTahsilatRaporuLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents CikanKargoListesiLink As BellaZo.LinkLabel
+    Friend WithEvents GidenKargoRaporuLink As BellaZo.LinkLabel
+    Friend WithEvents CiroAnalizRaporuLink As BellaZo.LinkLabel
+    Friend WithEvents GelenKargoRaporuLink As BellaZo.LinkLabel
+    Friend WithEvents GunlukTahsilatRaporuLink As BellaZo.LinkLabel
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 End Class
