@@ -38,6 +38,7 @@ Friend Class Ana_Menu
         SECILENBIRIM.Enabled = False
     End Sub
     Private Sub Ana_Menu_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Kargo_Ara.TextBox.MinimumSize = New Size(200, 0) ' Mono sizes an empty ToolStripTextBox to its text
 
 
         Giris.ShowDialog()

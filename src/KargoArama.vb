@@ -5,6 +5,7 @@ Public Class KargoArama
     ''' searches by itself when it loads.
     ''' </summary>
     Private Sub KargoArama_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Sorgulama.TextBox.MinimumSize = New Size(200, 0) ' as Ana_Menu's Kargo_Ara
         KargoSorgula()
     End Sub
 

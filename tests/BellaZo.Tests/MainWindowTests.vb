@@ -120,6 +120,7 @@ Public Class MainWindowJobTests
         Dim opened As Form = Nothing
         Ui.Answering(DialogResult.OK,
             Sub()
+                Assert.Equal(200, Session.Forms.Ana_Menu.Kargo_Ara.Bounds.Width)
                 Session.Forms.Ana_Menu.Kargo_Ara.Text = "ZEYTINCI"
                 Session.Forms.Ana_Menu.AramaButtonu1.PerformClick()
                 Assert.Equal("", Session.Forms.Ana_Menu.Kargo_Ara.Text)
