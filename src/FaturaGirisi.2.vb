@@ -6,6 +6,7 @@ Partial Public Class FaturaGirisi
         Bar_Goster.Minimum = 0
         AL_UNVANI.Text = ""
         AL_ADRES.Text = ""
+        AL_IL.SelectedIndex = -1
         AL_IL.Text = ""
         AL_ILCE.Items.Add("")
         AL_ILCE.Text = ""
@@ -47,6 +48,7 @@ Partial Public Class FaturaGirisi
         Bar_Goster.Minimum = 0
         GN_UNVANI.Text = ""
         GN_ADRES.Text = ""
+        GN_IL.SelectedIndex = -1
         GN_IL.Text = ""
         GN_ILCE.Items.Add("")
         GN_ILCE.Text = ""

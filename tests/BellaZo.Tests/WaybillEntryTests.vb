@@ -54,14 +54,18 @@ Public Class WaybillEntryTests
         Dim before = Numbers()
         Dim messages As List(Of String) = Nothing
         Dim printed = Printing(Sub() messages = OnForm(Sub(g)
-                                                           Fill(g, "WAYBILL FATURASIZ", "1")
-                                                           g.FATURA_DURUMU.Checked = False
-                                                           g.Button_Kaydetme.PerformClick()
+                                                           For Each receiver In {"WAYBILL FATURASIZ", "WAYBILL FATURASIZ 2"}
+                                                               Fill(g, receiver, "1")
+                                                               g.FATURA_DURUMU.Checked = False
+                                                               g.Button_Kaydetme.PerformClick()
+                                                           Next
                                                        End Sub))
-        Assert.Equal({Confirm, "BARKOD YAZICI KAPALI veya SERİALPORT HATALI"}, messages)
+        Dim answers = {Confirm, "BARKOD YAZICI KAPALI veya SERİALPORT HATALI"}
+        Assert.Equal(answers.Concat(answers), messages)
         Dim row = Saved("WAYBILL FATURASIZ")
         Assert.Equal({"", "False", unitRef}, {row("FATURA_NO"), row("FATURA_DURUMU"), row("TAHSILAT_BIRIM")}.Select(Function(v) v.ToString()))
-        Assert.Equal({TAMAMLA10(CStr(Val(before(0)) + 1)), before(1)}, Numbers())
+        Assert.Equal("1", Saved("WAYBILL FATURASIZ 2")("VARIS_BIRIM").ToString()) ' the same province again after KAYDET cleared it
+        Assert.Equal({TAMAMLA10(CStr(Val(before(0)) + 2)), before(1)}, Numbers())
         Assert.Equal("", printed)
     End Sub
 
