@@ -183,6 +183,7 @@ Partial Public Class FaturaGirisi
                 Seciminiz = MsgBox("SEÇİLEN ATF FATURALANDIRILMAMIŞ. FATURALANDIRMAK İSTER MİSİNİZ?", vbYesNo, "WELVIREX YAZILIM") 'MşgBox penceresinden gelen değeri almak için
                 If Seciminiz = vbYes Then
                     Try
+                        FATURA_DURUMU.Checked = True ' NumaraEkle advances the invoice number only while this is ticked
                         BirimBilgileriniAl()
                         Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET FATURA_SERI=▓" & FATURA_SERI.Text.ToUpper & "▓,FATURA_NO=▓" & FATURA_NO.Text.ToUpper & "▓,FATURA_TIPI=▓TEKLI▓,FATURA_DURUMU=▓1▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
                         NumaraEkle()

@@ -108,18 +108,19 @@ Public Class WaybillEntryTests
             g.BARKOD_DURUMU.Checked = False
             g.Button_Kaydetme.PerformClick()
             Dim state = Sub() rows.Add(String.Join("|", {"FATURA_NO", "FATURA_DURUMU", "ACTIVE"}.Select(Function(c) Saved("WAYBILL DÜZELTME")(c).ToString())))
+            Correct(g, "WAYBILL DÜZELTME", "ATF YAZ")
             Correct(g, "WAYBILL DÜZELTME", "FATURA YAZ") : state()
             Correct(g, "WAYBILL DÜZELTME", "FATURA İPTAL") : state()
             Correct(g, "WAYBILL DÜZELTME", "FATURA YAZ") : state()
             Correct(g, "WAYBILL DÜZELTME", "ATF İPTAL") : state()
         End Sub))
         Dim invoice = {"SEÇİLEN ATF FATURALANDIRILMAMIŞ. FATURALANDIRMAK İSTER MİSİNİZ?", "FATURALANDIRMA İŞLEMİ TAMAMLANDI. FATURAYI YAZDIRMAK İSTER MİSİNİZ?"}
-        Assert.Equal({Confirm}.Concat(invoice).Concat({"FATURAYI İPTAL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "FATURA İPTAL İŞLEMİ TAMAMLANDI"}).Concat(invoice).Concat(
+        Assert.Equal({Confirm, "ATF TEKRAR YAZDIRMAK İSTEDİĞİNİZDEN EMİN MİSİNİZ?"}.Concat(invoice).Concat({"FATURAYI İPTAL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "FATURA İPTAL İŞLEMİ TAMAMLANDI"}).Concat(invoice).Concat(
                      {"ATF FATURALANDIRILMIŞ YİNEDE İPTAL ETMEK İSTER MİSİNİZ?", "ATF İPTAL İŞLEMİ TAMAMLANDI"}), messages)
         Dim second = TAMAMLA10(CStr(Val(before(1)) + 1))
         Assert.Equal({before(1) & "|True|True", "|False|True", second & "|True|True", "|False|False"}, rows)
         Assert.Equal(TAMAMLA10(CStr(Val(before(1)) + 2)), Numbers()(1))
-        Assert.Matches("^=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & before(1) & "[^\n]*AL_UNVANI=WAYBILL DÜZELTME[^\n]*\n=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & second & "[^\n]*\n$", printed)
+        Assert.Matches("^=== AtfYazdirma.rpt\n[^\n]*\n=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & before(1) & "[^\n]*AL_UNVANI=WAYBILL DÜZELTME[^\n]*\n=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & second & "[^\n]*\n$", printed)
     End Sub
 
     <Fact>
