@@ -112,7 +112,9 @@ Friend Class Ana_Menu
         OpenFile.FileName = ""
         OpenFile.Filter = "Resim (*.JPG)|*.JPG|All Files (*.*)|*.*"
         If OpenFile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim EskiResim As Image = Me.BackgroundImage
             Me.BackgroundImage = Image.FromFile(OpenFile.FileName)
+            If EskiResim IsNot Nothing Then EskiResim.Dispose()
             Dim AyarDosyasi As New IniFiles("App_Data\SystemWelvirex.ini")
             AyarDosyasi.Yaz("String", "ScreenMode", OpenFile.FileName)
         End If
@@ -183,6 +185,8 @@ Friend Class Ana_Menu
         For Each ROW As DataRow In Datalar.Tables(0).Rows
             SECILEN_BIRIMREF = CStr(ROW("REF_KODU"))
             SECILEN_BIRIMTIP = ROW("BIRIM_TIPI").ToString
+            BIRIM_TIPI.Text = ROW("BIRIM_TIPI").ToString
+            BOLGE_REF = ROW("BOLGE_REF").ToString
             SECILEN_BIRIMADI = ROW("BIRIM_KODU").ToString & " - " & ROW("BIRIM_ADI").ToString
             BIRIM_ADRESI = ROW("ADRES").ToString & " " & ROW("ILCE_ADI").ToString & "/" & ROW("SEHIR_ADI").ToString
         Next

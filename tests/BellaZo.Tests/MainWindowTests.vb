@@ -92,7 +92,7 @@ Public Class MainWindowJobTests
         Dim yeniRef = Session.Rows("SELECT REF_KODU FROM WELVIREX_001_BIRIMLER WHERE BIRIM_KODU=▓945▓")(0)(0).ToString
         Dim saved = {SECILEN_BIRIMREF, SECILEN_BIRIMTIP, SECILEN_BIRIMADI, BIRIM_ADRESI}
         Dim combo As ToolStripComboBox = Nothing
-        Dim savedText As String = Nothing
+        Dim savedText As String = Nothing, tip As String = Nothing
         Try
             Ui.Run(Sub()
                        combo = MainWindowLoginTests.BirimKutusu()
@@ -100,14 +100,19 @@ Public Class MainWindowJobTests
                        Session.Forms.Ana_Menu.BirimSeciniz()
                        combo.SelectedItem = "945 - ANAPENCERE AKTARMA"
                        Session.Raise(combo, "OnDropDownClosed", EventArgs.Empty)
+                       tip = Session.Forms.Ana_Menu.BIRIM_TIPI.Text
                    End Sub)
+            Assert.Equal("AKTARMA MERKEZİ", tip)
             Assert.Equal(yeniRef, SECILEN_BIRIMREF)
             Assert.Equal("AKTARMA MERKEZİ", SECILEN_BIRIMTIP)
             Assert.Equal("945 - ANAPENCERE AKTARMA", SECILEN_BIRIMADI)
             Assert.Equal("SANAYİ SİTESİ SELÇUKLU/KONYA", BIRIM_ADRESI)
         Finally
             SECILEN_BIRIMREF = saved(0) : SECILEN_BIRIMTIP = saved(1) : SECILEN_BIRIMADI = saved(2) : BIRIM_ADRESI = saved(3)
-            Ui.Run(Sub() combo.Text = savedText)
+            Ui.Run(Sub()
+                       combo.SelectedItem = savedText
+                       Session.Raise(combo, "OnDropDownClosed", EventArgs.Empty)
+                   End Sub)
         End Try
     End Sub
 
