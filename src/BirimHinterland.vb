@@ -230,13 +230,14 @@ Public Class BirimHinterland
             For Each Row As DataRow In Datalar.Tables(0).Rows
                 Hhat_Adi.Items.Add(TAMAMLA6(Row("REF_KODU").ToString) & " - " & Row("HAT_ADI").ToString)
             Next
-            Hhat_Adi.SelectedIndex = 0
+            If Hhat_Adi.Items.Count > 0 Then Hhat_Adi.SelectedIndex = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
 
     Private Sub DataGridView2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView2.Click
+        If DataGridView2.CurrentRow Is Nothing Then Exit Sub
         Button1.Visible = True
         Hinter_Ref.Text = DataGridView2.CurrentRow.Cells("REF_KODU").Value
         Hilce_Adi.Text = DataGridView2.CurrentRow.Cells("ILCE_ADI").Value
