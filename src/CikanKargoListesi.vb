@@ -54,6 +54,8 @@ Public Class CikanKargoListesi
             DipToplamAl()
         Catch ex As Exception
             MsgBox(ex.Message, , "KARGO TAKİP")
+        Finally
+            BEKLEYIN.Visible = False
         End Try
     End Sub
     Sub DipToplamAl()
@@ -101,7 +103,9 @@ Public Class CikanKargoListesi
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            MsgBox(ex.Message, , "KARGO TAKİP")
+        Finally
+            BEKLEYIN.Visible = False
         End Try
     End Sub
     Sub GridSetings()
@@ -274,9 +278,8 @@ Public Class CikanKargoListesi
     End Sub
     Private Sub BIRIM_LISTESI_DropDownClosed(sender As Object, e As EventArgs) Handles BIRIM_LISTESI.DropDownClosed
         Try
-            Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
-            For Each Row As DataRow In Datalar.Tables(0).Rows
+            Dim BirimData As DataSet = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+            For Each Row As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = Row.Item("REF_KODU")
             Next
         Catch ex As Exception
