@@ -136,7 +136,8 @@ Partial Public Class CiroAnalizRaporu
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            BEKLEYIN.Visible = False
+            MsgBox(ex.Message, , "WELVIREX YAZILIM")
         End Try
 
     End Sub
