@@ -31,9 +31,10 @@ Public Class EskiAlicilar
         DataGridView1.Columns("ATF_TARIH").Width = 70
     End Sub
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Try
             DATALAR.Tables.Clear()
-            DATALAR = Service.ReadData("SELECT REF_KODU,GN_UNVANI,GN_ADRES,GN_ILCE,GN_IL,GN_VERGID,GN_VERGIN,GN_EPOSTA,GN_TEL,AL_UNVANI,AL_ADRES,AL_ILCE,AL_IL,AL_VERGID,AL_VERGIN,AL_EPOSTA,AL_TEL FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE REF_KODU=▓" & DataGridView1.CurrentRow.Cells.Item("REF_KODU").Value & "▓ AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+            DATALAR = Service.ReadData("SELECT REF_KODU,GN_UNVANI,GN_ADRES,GN_ILCE,GN_IL,GN_VERGID,GN_VERGIN,GN_EPOSTA,GN_TEL,AL_UNVANI,AL_ADRES,AL_ILCE,AL_IL,AL_VERGID,AL_VERGIN,AL_EPOSTA,AL_TEL FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE REF_KODU=▓" & DataGridView1.Rows(e.RowIndex).Cells.Item("REF_KODU").Value & "▓ AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
             For Each MIGRO As DataRow In DATALAR.Tables.Item(0).Rows
                 FaturaGirisi.AL_UNVANI.Text = MIGRO("AL_UNVANI").ToString
                 FaturaGirisi.AL_ADRES.Text = MIGRO.Item("AL_ADRES").ToString
