@@ -11,7 +11,7 @@ Public Class EskiGondericiler
     Sub BirimListele()
         Try
             Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE ▓░" & BellaZo.FaturaGirisi.GN_UNVANI.Text & "░▓ OR GN_UNVANI LIKE ▓░" & BellaZo.FaturaGirisi.GN_UNVANI.Text & "░▓) AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE " & SqlMetin("░" & BellaZo.FaturaGirisi.GN_UNVANI.Text & "░") & " OR GN_UNVANI LIKE " & SqlMetin("░" & BellaZo.FaturaGirisi.GN_UNVANI.Text & "░") & ") AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
             DataGridView1.DataSource = Datalar.Tables(0)
             GridSetings()
         Catch ex As Exception
@@ -75,7 +75,7 @@ Public Class EskiGondericiler
     Sub MusteriSorgula()
         Try
             Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓ OR  GN_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓) AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & " OR  GN_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & ") AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
             DataGridView1.DataSource = Datalar.Tables(0)
             GridSetings()
             Sorgulama.Text = ""
