@@ -227,6 +227,10 @@ Partial Public Class FaturaGirisi
         Try
             Datalar.Tables.Clear()
             Datalar = Service.ReadData("SELECT WELVIREX_" & FIRMA_REF & "_ILLER.IL_ADI,WELVIREX_" & FIRMA_REF & "_ILCELER.ILCE_ADI,AKTARMA_REF,WELVIREX_" & FIRMA_REF & "_BIRIMLER.BIRIM_ADI,WELVIREX_" & FIRMA_REF & "_BIRIMLER.REF_KODU,WELVIREX_" & FIRMA_REF & "_BIRIMLER.HAT_REF FROM WELVIREX_" & FIRMA_REF & "_ILCELER INNER JOIN WELVIREX_" & FIRMA_REF & "_ILLER ON WELVIREX_" & FIRMA_REF & "_ILCELER.ILLER_REF=WELVIREX_" & FIRMA_REF & "_ILLER.REF_KODU INNER JOIN WELVIREX_" & FIRMA_REF & "_BIRIMLER ON WELVIREX_" & FIRMA_REF & "_ILCELER.BIRIM_REF=WELVIREX_" & FIRMA_REF & "_BIRIMLER.REF_KODU WHERE WELVIREX_" & FIRMA_REF & "_ILLER.IL_ADI=▓" & AL_IL.Text & "▓ AND WELVIREX_" & FIRMA_REF & "_ILCELER.ILCE_ADI=▓" & AL_ILCE.Text & "▓", SaveCommand)
+            VARIS_BIRIM.Text = ""
+            VARIS_BIRIMI = Nothing
+            VARIS_AKTARMA = Nothing
+            HAT_REF = Nothing
             For Each oRow As DataRow In Datalar.Tables(0).Rows
                 VARIS_BIRIM.Text = oRow("BIRIM_ADI").ToString()
                 VARIS_BIRIMI = oRow("REF_KODU").ToString()
