@@ -34,9 +34,9 @@ Partial Public Class FaturaGirisi
                 ' Both lookup buttons write these shared contract fields, so whichever party was
                 ' loaded last sets the pricing.
                 SOZLESME_TIPI.Text = c("SOZLESME_TIPI").ToString
-                SOZLESME_ISKONTO.Text = c("ISKONTO_ORANI")
-                SOZLESME_HACIM.Text = c("PARCA_HACMI")
-                SOZLESME_DOSYA.Text = c("DOSYA_FIYATI")
+                SOZLESME_ISKONTO.Text = c("ISKONTO_ORANI").ToString
+                SOZLESME_HACIM.Text = c("PARCA_HACMI").ToString
+                SOZLESME_DOSYA.Text = c("DOSYA_FIYATI").ToString
             Next
 
         End If
@@ -62,9 +62,9 @@ Partial Public Class FaturaGirisi
                 AL_EPOSTA.Text = c("E_POSTA").ToString
                 AL_TEL.Text = c("TEL_NO").ToString
                 SOZLESME_TIPI.Text = c("SOZLESME_TIPI").ToString
-                SOZLESME_ISKONTO.Text = c("ISKONTO_ORANI")
-                SOZLESME_HACIM.Text = c("PARCA_HACMI")
-                SOZLESME_DOSYA.Text = c("DOSYA_FIYATI")
+                SOZLESME_ISKONTO.Text = c("ISKONTO_ORANI").ToString
+                SOZLESME_HACIM.Text = c("PARCA_HACMI").ToString
+                SOZLESME_DOSYA.Text = c("DOSYA_FIYATI").ToString
             Next
 
         End If
