@@ -185,7 +185,7 @@ Partial Public Class FaturaGirisi
                     Try
                         FATURA_DURUMU.Checked = True ' NumaraEkle advances the invoice number only while this is ticked
                         BirimBilgileriniAl()
-                        Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET FATURA_SERI=▓" & FATURA_SERI.Text.ToUpper & "▓,FATURA_NO=▓" & FATURA_NO.Text.ToUpper & "▓,FATURA_TIPI=▓TEKLI▓,FATURA_DURUMU=▓1▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
+                        Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET FATURA_SERI=" & SqlMetin(FATURA_SERI.Text.ToUpper) & ",FATURA_NO=" & SqlMetin(FATURA_NO.Text.ToUpper) & ",FATURA_TIPI=▓TEKLI▓,FATURA_DURUMU=▓1▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
                         NumaraEkle()
 
                         Seciminiz = MsgBox("FATURALANDIRMA İŞLEMİ TAMAMLANDI. FATURAYI YAZDIRMAK İSTER MİSİNİZ?", vbYesNo, "WELVIREX YAZILIM") 'MşgBox penceresinden gelen değeri almak için
@@ -247,16 +247,18 @@ Partial Public Class FaturaGirisi
             FaturaBilgiAl()
             If FAT_DURUM = True Then
                 Seciminiz = MsgBox("ATF FATURALANDIRILMIŞ YİNEDE İPTAL ETMEK İSTER MİSİNİZ?", vbYesNo, "WELVIREX YAZILIM") 'MşgBox penceresinden gelen değeri almak için
-                If Seciminiz = vbYes Then
+            Else
+                Seciminiz = MsgBox("ATF İPTAL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", vbYesNo, "WELVIREX YAZILIM") 'MşgBox penceresinden gelen değeri almak için
+            End If
+            If Seciminiz = vbYes Then
 
-                    Try
-                        Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET FATURA_SERI=▓▓,FATURA_NO=▓▓,FATURA_TIPI=▓▓,FATURA_DURUMU=▓0▓,ACTIVE=▓0▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
-                        MsgBox("ATF İPTAL İŞLEMİ TAMAMLANDI", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
-                        Duzeltme_Paneli.Visible = False
-                    Catch ex As Exception
-                        MsgBox(ex.Message, MsgBoxStyle.Critical, "WELVIREX YAZILIM")
-                    End Try
-                End If
+                Try
+                    Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET FATURA_SERI=▓▓,FATURA_NO=▓▓,FATURA_TIPI=▓▓,FATURA_DURUMU=▓0▓,ACTIVE=▓0▓ WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
+                    MsgBox("ATF İPTAL İŞLEMİ TAMAMLANDI", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
+                    Duzeltme_Paneli.Visible = False
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "WELVIREX YAZILIM")
+                End Try
             End If
         End If
     End Sub
@@ -269,6 +271,7 @@ Partial Public Class FaturaGirisi
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         GECICI_REF = DataGridView1.CurrentRow.Cells("REF_KODU").Value
         BARKODBASLAM.Text = 1
         BARKODBITTIS.Text = DataGridView1.CurrentRow.Cells("PARCA_ADET").Value
