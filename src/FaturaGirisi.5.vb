@@ -33,6 +33,7 @@ Partial Public Class FaturaGirisi
                                   SaveCommand)
             ONAYSIZ_KAYIT = Datalar.Tables(0).Rows.Count
         Catch ex As Exception
+            ONAYSIZ_KAYIT = 1
             MsgBox(ex.Message, vbCritical, "WELVIREX YAZILIM")
         End Try
     End Sub
