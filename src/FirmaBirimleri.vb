@@ -5,6 +5,7 @@ Public Class FirmaBirimleri
         If USER_YETKISI = "USER" Or USER_YETKISI = "" Then
             MsgBox("UYGULAMANIN BU BÖLÜMÜNE GİRİŞ İÇİN YETKİNİZ BULUNMUYOR.", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Me.Close()
+            Exit Sub
         End If
         Ustyazi.Parent = Ustsatir
         Ustyazi.BackColor = Color.Transparent
@@ -38,9 +39,9 @@ Public Class FirmaBirimleri
         End Try
 
 
-        BirimListele()
-
         BirimlerDegerleriAl()
+
+        BirimListele()
     End Sub
     Sub GetBirimler()
 
@@ -57,6 +58,11 @@ Public Class FirmaBirimleri
 
             If Datalar.Tables(0).Rows.Count <= 0 Then
                 Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_BIRIMLER(BIRIM_KODU,BIRIM_ADI,KASA_TARIHI,BIRIM_RISKI,KASA_NAKIT,KASA_ONAY,ACTIVE) VALUES(▓101▓,▓WELVIREX YAZILIM LİMİTED ŞİRKETİ▓,▓29.09.2000▓,0,0,0,0)", SaveCommand)
+                Datalar = Service.ReadData("SELECT TOP 1 *, BOLGE_ADI=(SELECT BIRIM.BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER BIRIM WHERE WELVIREX_" & _
+                FIRMA_REF & "_BIRIMLER.BOLGE_REF=BIRIM.REF_KODU),HAT_ADI=(SELECT HAT_ADI FROM WELVIREX_" & FIRMA_REF & _
+                "_HATLAR WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_BIRIMLER.HAT_REF),AKTARMA_ADI=(SELECT BIRIM.BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & _
+                "_BIRIMLER BIRIM WHERE WELVIREX_" & FIRMA_REF & "_BIRIMLER.AKTARMA_REF=BIRIM.REF_KODU),FIRMA_ADI=(SELECT KISA_ADI FROM WELVIREX_FIRMA WHERE WELVIREX_FIRMA.REF_KODU=WELVIREX_" & _
+                FIRMA_REF & "_BIRIMLER.FIRMA_REF)FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER ORDER BY REF_KODU DESC", SaveCommand)
             End If
 
             BilgileriGoster()
@@ -137,21 +143,21 @@ Public Class FirmaBirimleri
 
         Try
 
-            Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_BIRIMLER SET BIRIM_KODU=▓" & Birim_Kodu.Text & "▓,BIRIM_ADI=▓" & Birim_Adi.Text.ToUpper & _
-                                                                    "▓,ADRES=▓" & Adres.Text.ToUpper & "▓,ILCE_ADI=▓" & Ilce_Adi.Text.ToUpper & "▓,SEHIR_ADI=▓" & Sehir_Adi.Text.ToUpper & _
-                                                                    "▓,TEL_NO=▓" & Tel_No.Text & "▓,E_POSTA=▓" & E_Posta.Text & _
-                                                                    "▓,FATURA_SERI=▓" & Fatura_Seri.Text & "▓,FATURA_NO=▓" & Fatura_No.Text & "▓,ATF_SERI=▓" & Atf_Seri.Text & "▓,ATF_NO=▓" & Atf_No.Text & _
-                                                                    "▓,BARKOD_PORTU=▓" & Barkod_Portu.Text & "▓,BASKI_HIZI=▓" & Baski_Hizi.Text & "▓,BASKI_SICAK=▓" & Baski_Sicak.Text & _
-                                                                    "▓,BARKOD_TIPI=▓" & Barkod_Tipi.Text & "▓,BARKOD_BEKLE=▓" & Barkod_Bekle.Text & _
-                                                                    "▓,YAZDIR_FAT=▓" & Yazdir_FAT.Text & "▓,YAZDIR_ATF=▓" & Yazdir_ATF.Text & "▓,YAZDIR_TTI=▓" & Yazdir_TTI.Text & "▓,KASA_TARIHI=▓" & DateKaydet(Kasa_Tarihi.Text) & _
-                                                                    "▓,KASA_ONAY=▓" & CheckBox1.CheckState & "▓,BIRIM_TIPI=▓" & Birim_Tipi.Text & "▓,BIRIM_STATU=▓" & Birim_Statu.Text & _
-                                                                    "▓,ACTIVE=▓" & Birim_Aktif & "▓,BARKOD_DURUMU=▓" & Barkod_Aktif & "▓,KASA_NAKIT=" & SayiDeger(Kasa_Nakit.Text) & ",BIRIM_RISKI=" & SayiDeger(Birim_Riski.Text) & _
+            Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_BIRIMLER SET BIRIM_KODU=" & SqlMetin(Birim_Kodu.Text) & ",BIRIM_ADI=" & SqlMetin(Birim_Adi.Text.ToUpper) & _
+                                                                    ",ADRES=" & SqlMetin(Adres.Text.ToUpper) & ",ILCE_ADI=" & SqlMetin(Ilce_Adi.Text.ToUpper) & ",SEHIR_ADI=" & SqlMetin(Sehir_Adi.Text.ToUpper) & _
+                                                                    ",TEL_NO=" & SqlMetin(Tel_No.Text) & ",E_POSTA=" & SqlMetin(E_Posta.Text) & _
+                                                                    ",FATURA_SERI=" & SqlMetin(Fatura_Seri.Text) & ",FATURA_NO=" & SqlMetin(Fatura_No.Text) & ",ATF_SERI=" & SqlMetin(Atf_Seri.Text) & ",ATF_NO=" & SqlMetin(Atf_No.Text) & _
+                                                                    ",BARKOD_PORTU=" & SqlMetin(Barkod_Portu.Text) & ",BASKI_HIZI=" & SqlMetin(Baski_Hizi.Text) & ",BASKI_SICAK=" & SqlMetin(Baski_Sicak.Text) & _
+                                                                    ",BARKOD_TIPI=" & SqlMetin(Barkod_Tipi.Text) & ",BARKOD_BEKLE=" & SqlMetin(Barkod_Bekle.Text) & _
+                                                                    ",YAZDIR_FAT=" & SqlMetin(Yazdir_FAT.Text) & ",YAZDIR_ATF=" & SqlMetin(Yazdir_ATF.Text) & ",YAZDIR_TTI=" & SqlMetin(Yazdir_TTI.Text) & ",KASA_TARIHI=▓" & DateKaydet(Kasa_Tarihi.Text) & _
+                                                                    "▓,KASA_ONAY=▓" & CheckBox1.CheckState & "▓,BIRIM_TIPI=" & SqlMetin(Birim_Tipi.Text) & ",BIRIM_STATU=" & SqlMetin(Birim_Statu.Text) & _
+                                                                    ",ACTIVE=▓" & Birim_Aktif & "▓,BARKOD_DURUMU=▓" & Barkod_Aktif & "▓,KASA_NAKIT=" & SayiDeger(Kasa_Nakit.Text) & ",BIRIM_RISKI=" & SayiDeger(Birim_Riski.Text) & _
                                                                     ",HAT_REF=" & Val(Mid(Bagli_Hat.Text, 1, 4)) & ",BOLGE_REF=" & Val(Mid(Bagli_Bolge.Text, 1, 4)) & ",AKTARMA_REF=" & Val(Mid(Aktarma_Mrk.Text, 1, 4)) & ",FIRMA_REF=" & _
-                                                                    FIRMA_REF & " WHERE REF_KODU=▓" & Ref_Kodu.Text & "▓", SaveCommand)
+                                                                    FIRMA_REF & " WHERE REF_KODU=" & SqlMetin(Ref_Kodu.Text), SaveCommand)
 
+            BirimlerDegerleriAl()
             GetBirimler()
             BirimListele()
-            BirimlerDegerleriAl()
 
 
             MsgBox("KAYIT İŞLEMİ TAMAMLANDI", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
@@ -265,7 +271,7 @@ Public Class FirmaBirimleri
             Try
                 Datalar.Tables.Clear()
 
-                Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_ADI LIKE ▓░" & TextBox1.Text & "░▓", SaveCommand)
+                Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_ADI LIKE " & SqlMetin("░" & TextBox1.Text & "░"), SaveCommand)
 
                 DataGridView1.DataSource = Datalar.Tables(0)
                 GridSetings()
@@ -328,7 +334,9 @@ Public Class FirmaBirimleri
                 Aktarma_Mrk.Items.Add(TAMAMLA4(DR("REF_KODU").ToString) & " - " & DR("BIRIM_ADI").ToString)
             Next
 
-            Aktarma_Mrk.SelectedIndex = 0
+            If Aktarma_Mrk.Items.Count > 0 Then
+                Aktarma_Mrk.SelectedIndex = 0
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
@@ -346,7 +354,9 @@ Public Class FirmaBirimleri
                 Bagli_Bolge.Items.Add(TAMAMLA4(DR("REF_KODU").ToString) & " - " & DR("BIRIM_ADI").ToString)
             Next
 
-            Bagli_Bolge.SelectedIndex = 0
+            If Bagli_Bolge.Items.Count > 0 Then
+                Bagli_Bolge.SelectedIndex = 0
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
@@ -365,7 +375,7 @@ Public Class FirmaBirimleri
 
             Try
 
-                Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_HATLAR(HAT_ADI,USER_REF) VALUES(▓" & Bagli_Hat.Text & "▓,▓1▓)", SaveCommand)
+                Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_HATLAR(HAT_ADI,USER_REF) VALUES(" & SqlMetin(Bagli_Hat.Text) & ",▓1▓)", SaveCommand)
                 Bagli_Hat.DropDownStyle = ComboBoxStyle.DropDownList
                 MsgBox(Bagli_Hat.Text & "  ADLI HAT EKLENDİ", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Catch ex As Exception

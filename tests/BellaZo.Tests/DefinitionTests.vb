@@ -26,8 +26,17 @@ Public Class DefinitionScreenTests
         Session.Start()
         Const Lines As String = "SELECT * FROM WELVIREX_001_HATLAR WHERE HAT_ADI=▓DEF HATTI▓"
         Dim saved As DataRow = Nothing, found As Integer = -1, lineCount As Integer = Session.Rows(Lines).Count
+        ' The newest unit, shown on opening, hangs on the second of two transfer centres; KAYDET keeps it there.
+        For Each code In {"9DT", "9DU"}
+            Session.Send("INSERT INTO WELVIREX_001_BIRIMLER(BIRIM_KODU,BIRIM_ADI,BIRIM_TIPI,KASA_TARIHI) VALUES(▓" & code & "▓,▓DEF AKTARMA " & code & "▓,▓AKTARMA MERKEZİ▓,▓2000-10-10▓)")
+        Next
+        Dim centre = OwnUnit("9DU", False)
+        Session.Send("INSERT INTO WELVIREX_001_BIRIMLER(BIRIM_KODU,BIRIM_ADI,BIRIM_TIPI,KASA_TARIHI,AKTARMA_REF) VALUES(▓9DV▓,▓DEF BAĞLI ŞUBE▓,▓ŞUBE MÜDÜRLÜĞÜ▓,▓2000-10-10▓," & centre & ")")
+        Dim keptCentre As String = Nothing
         Through(Session.Forms.Ana_Menu.BirimGirisleri,
                 Sub(f As FirmaBirimleri)
+                    Press(f, "Button1")
+                    keptCentre = Session.Rows("SELECT AKTARMA_REF FROM WELVIREX_001_BIRIMLER WHERE BIRIM_KODU=▓9DV▓")(0)(0).ToString()
                     Press(f, "Button3")                         ' EKLE: the new unit is shown
                     f.Birim_Kodu.Text = "9DA"
                     f.Birim_Adi.Text = "def deneme şubesi"
@@ -44,6 +53,7 @@ Public Class DefinitionScreenTests
                     Raise(f.Bagli_Hat, "OnKeyUp", New KeyEventArgs(Keys.Enter))
                     Press(f, "Button4")                         ' KART SİL
                 End Sub)
+        Assert.Equal(centre, keptCentre)
         Assert.Equal("DEF DENEME ŞUBESİ", saved("BIRIM_ADI"))
         Assert.Equal("ŞUBE MÜDÜRLÜĞÜ", saved("BIRIM_TIPI"))
         Assert.True(CBool(saved("ACTIVE")))
