@@ -127,7 +127,8 @@ Partial Public Class GidenKargoRaporu
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            MsgBox(ex.Message, , "WELVIREX YAZILIM")
+            BEKLEYIN.Visible = False
         End Try
     End Sub
 
