@@ -140,6 +140,7 @@ Partial Public Class GunlukKasaBulteni
             TAHSILAT_TUTAR.Text = Format(Val(Str(TAHSILAT_TUTAR.Text)), "#,##0.00")
             BEKLEYIN.Visible = False
         Catch exx As Exception
+            BEKLEYIN.Visible = False
             MsgBox(exx.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
