@@ -107,6 +107,7 @@ Partial Public Class GunlukKasaBulteni
             Rapor_Menu.ShowDialog()
             BEKLEYIN.Visible = False
         Catch Hata As Exception
+            BEKLEYIN.Visible = False
             MsgBox(Hata.Message, vbOKOnly, Title:="WELVIREX YAZILIM")
         End Try
     End Sub
