@@ -54,7 +54,8 @@ Partial Public Class GunlukKasaBulteni
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            BEKLEYIN.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
 
