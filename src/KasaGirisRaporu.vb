@@ -36,7 +36,8 @@ Public Class KasaGirisRaporu
                 End If
             Next
         Catch ex As Exception
-            Me.BEKLEYIN.Visible = True
+            Me.BEKLEYIN.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
     Sub KasaListesi()
@@ -77,6 +78,7 @@ Public Class KasaGirisRaporu
             GridSetings()
             Me.BEKLEYIN.Visible = False
         Catch ex As Exception
+            Me.BEKLEYIN.Visible = False
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Exit Sub
         End Try
@@ -139,8 +141,10 @@ Public Class KasaGirisRaporu
     End Sub
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
 
+        Dim ListeTablosu As DataTable = TryCast(Me.DataGridView1.DataSource, DataTable)
+        If ListeTablosu Is Nothing Then Exit Sub
         RaporSource = New KasaGirisCikisRapor
-        RaporSource.SetDataSource(Datalar.Tables(0))
+        RaporSource.SetDataSource(ListeTablosu)
         Rapor_Menu.Raporlama.ReportSource = RaporSource
         Rapor_Menu.ShowDialog()
 
