@@ -21,7 +21,7 @@ Public Class KasaHesaplari
 
             Try
                 Dim Command As String
-                Command = "INSERT INTO WELVIREX_" & FIRMA_REF & "_KASAHESAP(HESAP_KODU,HESAP_ADI,BAGLI_FIS,ACTIVE,USER_REF) VALUES(▓" & HESAP_KODU.Text & "▓,▓" & HESAP_ADI.Text.ToUpper & "▓,▓" & HESAP_TIPI.Text & "▓,1,▓" & USER_REF & "▓)"
+                Command = "INSERT INTO WELVIREX_" & FIRMA_REF & "_KASAHESAP(HESAP_KODU,HESAP_ADI,BAGLI_FIS,ACTIVE,USER_REF) VALUES(" & SqlMetin(HESAP_KODU.Text) & "," & SqlMetin(HESAP_ADI.Text.ToUpper) & ",▓" & HESAP_TIPI.Text & "▓,1,▓" & USER_REF & "▓)"
                 Service.SendData(Command, SaveCommand)
                 Call HesapListe()
                 Call GridSetings()
@@ -40,7 +40,7 @@ Public Class KasaHesaplari
             Call GridSetings()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "WELVIREX YAZILIM")
         End Try
     End Sub
     Sub GridSetings()
