@@ -163,7 +163,7 @@ Public Class KasaIslemleriOnay
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.ColumnIndex = DataGridView1.Columns("SECIM").Index Then
+        If e.ColumnIndex = DataGridView1.Columns("SECIM").Index AndAlso e.RowIndex >= 0 Then
             If DataGridView1.CurrentRow.Cells("SECIM").Value = True Then
                 DataGridView1.CurrentRow.Cells("SECIM").Value = False
             Else
