@@ -54,7 +54,8 @@ Public Class KasaOzetRaporu
             Next
 
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            BEKLEYIN.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
 
     End Sub
@@ -180,10 +181,10 @@ Public Class KasaOzetRaporu
 
     Public Sub RaporBirimiAl()
         Try
-            Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+            Dim BirimData As DataSet
+            BirimData = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
 
-            For Each gelen As DataRow In Datalar.Tables(0).Rows
+            For Each gelen As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = gelen("REF_KODU")
             Next
 

@@ -225,6 +225,7 @@ Public Class FinanceTests
                      k.BITTIS_TARIH.Text = FinanceCashDay.Day
                      k.Listele.PerformClick()
                      grid = CType(k.DataGridView1.DataSource, DataTable)
+                     Session.Raise(k.MenuStrip1.Items("BIRIM_LISTESI"), "OnDropDownClosed", EventArgs.Empty)
                      k.Yazdir.PerformClick()
                  End Sub))
         Assert.Equal("1.234,50", Rows(grid, "BIRIM_ADI", "MERKEZ ŞUBE").Single()("GUNLUK_GIRIS"))
@@ -254,6 +255,7 @@ Public Class FinanceTests
                      k.BITTIS_TARIH.Text = FinanceCashDay.Day
                      k.AramaButtonu.PerformClick()
                      grid = CType(k.DataGridView1.DataSource, DataTable)
+                     Session.Raise(k.MenuStrip1.Items("BIRIM_LISTESI"), "OnDropDownClosed", EventArgs.Empty)
                      k.ToolStripMenuItem1.PerformClick()
                  End Sub))
         For Each listed As DataTable In {grid, report.DataSource}
