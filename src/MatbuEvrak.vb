@@ -11,7 +11,7 @@ Public Class MatbuEvrak
         Seciminiz = MsgBox("BİLGİLERİ KAYIT ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", vbYesNo, "WELVIREX YAZILIM")
         If Seciminiz = 6 Then
             Try
-                Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_BIRIMLER SET FATURA_SERI=▓" & Fatura_Seri.Text & "▓,FATURA_NO=▓" & TAMAMLA10(Fatura_No.Text) & "▓,ATF_SERI=▓" & Atf_Seri.Text & "▓,ATF_NO=▓" & TAMAMLA10(Atf_No.Text) & "▓ WHERE REF_KODU=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+                Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_BIRIMLER SET FATURA_SERI=" & SqlMetin(Fatura_Seri.Text) & ",FATURA_NO=" & SqlMetin(TAMAMLA10(Fatura_No.Text)) & ",ATF_SERI=" & SqlMetin(Atf_Seri.Text) & ",ATF_NO=" & SqlMetin(TAMAMLA10(Atf_No.Text)) & " WHERE REF_KODU=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
                 MsgBox("KAYIT İŞLEMİ TAMAMLANDI", , "WELVIREX YAZILIM")
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "WELVIREX YAZILIM")
