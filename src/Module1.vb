@@ -446,12 +446,12 @@ c:      YAZIYLA_YAZI = "Hata"
         Public Property FileName(ByVal strFilename As String) As String
             Get
 
-                Return strFilename
+                Return Me.strFilename
 
             End Get
 
             Set(ByVal value As String)
-                strFilename = value
+                Me.strFilename = value
             End Set
         End Property
 
