@@ -53,7 +53,7 @@ Partial Public Class GidenKargoRaporu
             End If
 
             RAPOR_BASLIK = "GİDEN KARGO RAPORU"
-            SendCommand = "SELECT DETAY=▓DETAY▓,RAPOR_BASLIK=▓" & RAPOR_BASLIK & "▓,BASLA_TARIH=▓" & BASLA_TARIH.Text & "▓,BITTIS_TARIH=▓" & BITTIS_TARIH.Text & "▓,BIRIM_ADRES=▓" & BIRIM_ADRESI & "▓,YAN_BASLIK=▓" & YAN_BASLIK & "▓,BIRIM_ADI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & _
+            SendCommand = "SELECT DETAY=▓DETAY▓,RAPOR_BASLIK=▓" & RAPOR_BASLIK & "▓,BASLA_TARIH=▓" & BASLA_TARIH.Text & "▓,BITTIS_TARIH=▓" & BITTIS_TARIH.Text & "▓,BIRIM_ADRES=▓" & BIRIM_ADRESI & "▓,YAN_BASLIK=" & SqlMetin(YAN_BASLIK) & ",BIRIM_ADI=(SELECT BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & _
                           "_BIRIMLER WHERE REF_KODU=WELVIREX_" & _
                           FIRMA_REF & _
                           "_ATFLER.BIRIM_REF), " & _

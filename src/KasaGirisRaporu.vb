@@ -58,7 +58,7 @@ Public Class KasaGirisRaporu
             Datalar.Tables.Clear()
             SendCommand = "SELECT RAPOR_BASLIK=▓" + RAPOR_BASLIK + "▓," +
                                   "TARIH_ARALIGI=▓" + TARIH_ARALIGI + "▓," +
-                                  "YAN_BASLIK=▓" + YAN_BASLIK + "▓," +
+                                  "YAN_BASLIK=" + SqlMetin(YAN_BASLIK) + "," +
                                   "FIRMA_ADI=▓" + FIRMA_ADI + "▓," +
                                   "REF_KODU,TARIH,FIS_TIPI, " +
                                   "BIRIM_ADI=(SELECT BIRIM_ADI FROM WELVIREX_" + FIRMA_REF + "_BIRIMLER WHERE REF_KODU=WELVIREX_" + FIRMA_REF + "_KASAFIS.BIRIM_REF), " +
