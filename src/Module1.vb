@@ -10,7 +10,24 @@ Imports CrystalDecisions.Shared
 Module Module1
 
 
-    Public RaporSource As ReportDocument
+    Private RaporBelgesi As ReportDocument
+
+    ''' <summary>
+    ''' The report being shown or printed. Setting a new one closes the one before it, so the
+    ''' report engine's jobs don't pile up while reports are opened again and again.
+    ''' </summary>
+    Public Property RaporSource As ReportDocument
+        Get
+            Return RaporBelgesi
+        End Get
+        Set(ByVal value As ReportDocument)
+            If RaporBelgesi IsNot Nothing AndAlso RaporBelgesi IsNot value Then
+                RaporBelgesi.Close()
+                RaporBelgesi.Dispose()
+            End If
+            RaporBelgesi = value
+        End Set
+    End Property
 
     Public rawKind As Int32
 

@@ -45,6 +45,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             table = CType(data, DataTable)
         End Sub
 
+        ''' <summary>Lets go of the loaded file and the rows.</summary>
+        Public Sub Close()
+            loadedFile = ""
+            table = Nothing
+        End Sub
+
         Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim text As New StringBuilder()
             text.AppendLine("=== " & Name)

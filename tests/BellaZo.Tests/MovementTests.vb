@@ -83,7 +83,10 @@ Public Class MovementTests
         Dim a1 = Waybill("MVT7 TOPLU ALICI 1", 5, cols, ",▓1▓,▓▓,1," & musteri & ",100")
         Dim a2 = Waybill("MVT7 TOPLU ALICI 2", 5, cols, ",▓1▓,▓▓,1," & musteri & ",200")
         Dim seri = "", no = "", listed = 0, added = 0
-        Dim reports As New List(Of CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Dim names As New List(Of String), tables As New List(Of DataTable)
+        Dim shown As Action(Of Form) = Sub(d)
+                                           names.Add(Viewer(d).Name) : tables.Add(Viewer(d).DataSource)
+                                       End Sub
         Dim said = FromMenu(Menu6, Sub(f)
                                        Dim s = CType(f, TopluFaturalama)
                                        Days(s.BASLA_TARIH, s.BITTIS_TARIH, 5)
@@ -94,8 +97,8 @@ Public Class MovementTests
                                        Press(s.Button4)
                                        added = s.DataGridView2.Rows.Count
                                        Press(s.Button3)
-                                       Press(s.Button2, Sub(d) reports.Add(Viewer(d)))
-                                       Press(s.Button1, Sub(d) reports.Add(Viewer(d)))
+                                       Press(s.Button2, shown)
+                                       Press(s.Button1, shown)
                                    End Sub)
         Assert.Equal(2, listed)
         Assert.Equal(2, added)
@@ -105,11 +108,11 @@ Public Class MovementTests
             Assert.Equal({"True", "TOPLU", seri, no, "True"}, {r("FATURA_DURUMU").ToString, r("FATURA_TIPI").ToString, r("FATURA_SERI").ToString, r("FATURA_NO").ToString, r("TOPLUONAY_DURUMU").ToString})
         Next
         Assert.Equal(Val(no) + 1, Val(Session.Rows("SELECT FATURA_NO FROM WELVIREX_001_BIRIMLER WHERE REF_KODU=1")(0)(0)))
-        Assert.Equal("FauraYazdirma.rpt", reports(0).Name)
-        Assert.Equal("300,00", reports(0).DataSource.Rows(0)("FATURA_TUTARI"))
-        Assert.Equal("MVT7 TOPLU MUSTERI", reports(0).DataSource.Rows(0)("GN_UNVANI"))
-        Assert.Equal("TopluFaturaListe.rpt", reports(1).Name)
-        Assert.Equal(2, reports(1).DataSource.Rows.Count)
+        Assert.Equal("FauraYazdirma.rpt", names(0))
+        Assert.Equal("300,00", tables(0).Rows(0)("FATURA_TUTARI"))
+        Assert.Equal("MVT7 TOPLU MUSTERI", tables(0).Rows(0)("GN_UNVANI"))
+        Assert.Equal("TopluFaturaListe.rpt", names(1))
+        Assert.Equal(2, tables(1).Rows.Count)
     End Sub
 
     <Fact>
