@@ -283,7 +283,8 @@ Partial Public Class GelenKargoRaporu
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            BEKLEYIN.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
 

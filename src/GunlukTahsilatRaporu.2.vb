@@ -65,7 +65,8 @@ Partial Public Class GunlukTahsilatRaporu
                 End If
             Next
         Catch ex As Exception
-            BEKLEYIN.Visible = True
+            BEKLEYIN.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
         End Try
     End Sub
 
