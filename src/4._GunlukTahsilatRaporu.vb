@@ -252,11 +252,9 @@ Partial Public Class GunlukTahsilatRaporu
     Sub RaporBirimiAl()
         Try
 
-            Datalar.Tables.Clear()
+            Dim BirimData As DataSet = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
 
-            Datalar = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
-
-            For Each Satirlar As DataRow In Datalar.Tables(0).Rows
+            For Each Satirlar As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = Satirlar("REF_KODU")
 
             Next Satirlar

@@ -147,9 +147,8 @@ Partial Public Class GelenKargoRaporu
 
     Sub RaporBirimiAl()
         Try
-            Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
-            For Each row As DataRow In Datalar.Tables(0).Rows
+            Dim BirimData As DataSet = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+            For Each row As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = row.Item("REF_KODU")
             Next
         Catch ex As Exception

@@ -192,9 +192,8 @@ Partial Public Class GidenKargoRaporu
 
         Try
 
-            Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
-            For Each daRow As DataRow In Datalar.Tables(0).Rows
+            Dim BirimData As DataSet = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+            For Each daRow As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = daRow("REF_KODU")
             Next
 

@@ -69,8 +69,8 @@ Friend NotInheritable Class ReportSteps
     End Function
 
     ''' <summary>
-    ''' Opens the report's default instance afresh, lists the 101 entry (0), prints each type (1: what the
-    ''' viewer got), lists HEPSİ (2); no message box may open.
+    ''' Opens the report's default instance afresh, lists the 101 entry (0), closes the unit list again and
+    ''' prints each type (1: what the viewer got), lists HEPSİ (2); no message box may open.
     ''' </summary>
     Public Shared Function ListAndPrint(ByVal name As String, ByVal from As String, ByVal till As String) As String()
         Dim result(2) As String
@@ -81,6 +81,7 @@ Friend NotInheritable Class ReportSteps
                 f.Show()
                 Try
                     result(0) = ListUnit(f, "101", from, till)
+                    ChooseUnit(Item(Of ToolStripComboBox)(f, "BIRIM_LISTESI"), "101")
                     PrintEachType(f)
                     result(2) = ListUnit(f, "000", from, till)
                 Finally
