@@ -173,12 +173,12 @@ Partial Public Class GunlukTahsilatRaporu
         GN_VERGID.Text = DataGridView1.CurrentRow.Cells.Item("GN_VERGID").Value
         GN_VERGIN.Text = DataGridView1.CurrentRow.Cells.Item("GN_VERGIN").Value
 
+        TESLIM_DURUMU.Checked = DataGridView1.CurrentRow.Cells.Item("TESLIM_DURUMU").Value
         TESLIM_TARIHI.Text = Mid(DataGridView1.CurrentRow.Cells.Item("TESLIM_TARIHI").Value, 1, 10)
         TESLIM_SAAT.Text = Mid(DataGridView1.CurrentRow.Cells.Item("TESLIM_SAAT").Value, 1, 8)
         TESLIM_ALAN.Text = DataGridView1.CurrentRow.Cells.Item("TESLIM_ALAN").Value
         TC_KIMLIK.Text = DataGridView1.CurrentRow.Cells.Item("TC_KIMLIK").Value
 
-        TESLIM_DURUMU.Checked = DataGridView1.CurrentRow.Cells.Item("TESLIM_DURUMU").Value
         DEVIR_NEDENI.Text = DataGridView1.CurrentRow.Cells.Item("DEVIR_NEDENI").Value
 
         KargoHareket()

@@ -152,11 +152,11 @@ Partial Public Class CiroAnalizRaporu
         GN_ILCE.Text = DataGridView1.CurrentRow.Cells("GN_ILCE").Value
         GN_VERGID.Text = DataGridView1.CurrentRow.Cells("GN_VERGID").Value
         GN_VERGIN.Text = DataGridView1.CurrentRow.Cells("GN_VERGIN").Value
+        TESLIM_DURUMU.Checked = DataGridView1.CurrentRow.Cells("TESLIM_DURUMU").Value
         TESLIM_TARIHI.Text = Mid(DataGridView1.CurrentRow.Cells("TESLIM_TARIHI").Value, 1, 10)
         TESLIM_SAAT.Text = Mid(DataGridView1.CurrentRow.Cells("TESLIM_SAAT").Value, 1, 8)
         TESLIM_ALAN.Text = DataGridView1.CurrentRow.Cells("TESLIM_ALAN").Value
         TC_KIMLIK.Text = DataGridView1.CurrentRow.Cells("TC_KIMLIK").Value
-        TESLIM_DURUMU.Checked = DataGridView1.CurrentRow.Cells("TESLIM_DURUMU").Value
         DEVIR_NEDENI.Text = DataGridView1.CurrentRow.Cells("DEVIR_NEDENI").Value
         KargoHareket()
     End Sub
