@@ -37,6 +37,7 @@ Public Class EskiGondericiler
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Try
             Datalar.Tables.Clear()
             Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,GN_ADRES,GN_ILCE,GN_IL,GN_VERGID,GN_VERGIN,GN_EPOSTA,GN_TEL,AL_UNVANI,AL_ADRES,AL_ILCE,AL_IL,AL_VERGID,AL_VERGIN,AL_EPOSTA,AL_TEL FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE REF_KODU=▓" & DataGridView1.CurrentRow.Cells("REF_KODU").Value & "▓ AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)

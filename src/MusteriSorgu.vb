@@ -22,6 +22,7 @@ Public Class MusteriSorgu
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Try
             If SORGU_TALEP = "TOPLU FATURA" Then
                 Datalar.Tables.Clear()
