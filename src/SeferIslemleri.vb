@@ -497,7 +497,7 @@ Public Class SeferIslemleri
     End Sub
 
     Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
-        If e.ColumnIndex = DataGridView2.Columns("SECIM").Index Then
+        If e.ColumnIndex = DataGridView2.Columns("SECIM").Index AndAlso e.RowIndex >= 0 Then
             If DataGridView2.CurrentRow.Cells("SECIM").Value = True Then
                 DataGridView2.CurrentRow.Cells("SECIM").Value = False
             Else
@@ -508,7 +508,7 @@ Public Class SeferIslemleri
         End If
     End Sub
     Private Sub DataGridView3_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellClick
-        If e.ColumnIndex = DataGridView3.Columns("SECIM3").Index Then
+        If e.ColumnIndex = DataGridView3.Columns("SECIM3").Index AndAlso e.RowIndex >= 0 Then
             If DataGridView3.CurrentRow.Cells("SECIM3").Value = True Then
                 DataGridView3.CurrentRow.Cells("SECIM3").Value = False
             Else

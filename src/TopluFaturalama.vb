@@ -231,7 +231,7 @@ Public Class TopluFaturalama
         KargoHareket()
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.ColumnIndex = DataGridView1.Columns("SECIM").Index Then
+        If e.ColumnIndex = DataGridView1.Columns("SECIM").Index AndAlso e.RowIndex >= 0 Then
             If DataGridView1.CurrentRow.Cells("SECIM").Value = True Then
                 DataGridView1.CurrentRow.Cells("SECIM").Value = False
             Else
@@ -240,7 +240,7 @@ Public Class TopluFaturalama
         End If
     End Sub
     Private Sub DataGridView2_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
-        If e.ColumnIndex = DataGridView2.Columns("SECIM2").Index Then
+        If e.ColumnIndex = DataGridView2.Columns("SECIM2").Index AndAlso e.RowIndex >= 0 Then
             If DataGridView2.CurrentRow.Cells("SECIM2").Value = True Then
                 DataGridView2.CurrentRow.Cells("SECIM2").Value = False
             Else
