@@ -4,6 +4,7 @@ Public Class FirmaBilgileri
         If USER_YETKISI = "USER" Or USER_YETKISI = "" Then
             MsgBox("UYGULAMANIN BU BÖLÜMÜNE GİRİŞ İÇİN YETKİNİZ BULUNMUYOR.", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Me.Close()
+            Exit Sub
         End If
 
         'Yazıların arkaplanını şeffaf yapıyoruz

@@ -6,6 +6,7 @@ Public Class HesapGirisleri
 
             MsgBox("UYGULAMANIN BU BÖLÜMÜNE GİRİŞ İÇİN YETKİNİZ BULUNMUYOR.", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Me.Close()
+            Exit Sub
         End If
 
         Ustyazi.Parent = Ustsatir

@@ -5,6 +5,7 @@ Public Class MusteriSozlesme
         If USER_YETKISI = "USER" Or USER_YETKISI = "" Then
             MsgBox("UYGULAMANIN BU BÖLÜMÜNE GİRİŞ İÇİN YETKİNİZ BULUNMUYOR.", MsgBoxStyle.OkOnly, "WELVIREX YAZILIM")
             Me.Close()
+            Exit Sub
         End If
         Ustyazi.Parent = Ustsatir
         Ustyazi.BackColor = Color.Transparent
