@@ -100,7 +100,7 @@ Public Class AracBilgileri
             Try
 
                 Datalar.Tables.Clear()
-                Datalar = Service.ReadData("SELECT REF_KODU,PLAKA_NO,YETKILI_KISI FROM WELVIREX_" & FIRMA_REF & "_ARACLAR WHERE YETKILI_KISI LIKE ▓░" & TextBox1.Text & "░▓ OR PLAKA_NO LIKE ▓░" & TextBox1.Text & "░▓", SaveCommand)
+                Datalar = Service.ReadData("SELECT REF_KODU,PLAKA_NO,YETKILI_KISI FROM WELVIREX_" & FIRMA_REF & "_ARACLAR WHERE YETKILI_KISI LIKE " & SqlMetin("░" & TextBox1.Text & "░") & " OR PLAKA_NO LIKE " & SqlMetin("░" & TextBox1.Text & "░"), SaveCommand)
                 DataGridView1.DataSource = Datalar.Tables(0)
                 DataGridView1.Columns("REF_KODU").Visible = False
                 DataGridView1.Columns("PLAKA_NO").Width = 65

@@ -167,7 +167,7 @@ Public Class BirimHinterland
 
             Try
                 Datalar.Tables.Clear()
-                Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE ACTIVE=1 AND BIRIM_TIPI=▓ŞUBE MÜDÜRLÜĞÜ▓ AND BIRIM_ADI LIKE ▓░" & TextBox1.Text & "░▓", SaveCommand)
+                Datalar = Service.ReadData("SELECT REF_KODU,BIRIM_KODU,BIRIM_ADI FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE ACTIVE=1 AND BIRIM_TIPI=▓ŞUBE MÜDÜRLÜĞÜ▓ AND BIRIM_ADI LIKE " & SqlMetin("░" & TextBox1.Text & "░"), SaveCommand)
                 DataGridView1.DataSource = Datalar.Tables(0)
                 GridSetings1()
                 GetBirimler()
@@ -197,7 +197,7 @@ Public Class BirimHinterland
         If e.KeyCode = Keys.Enter Then
             Try
                 Datalar.Tables.Clear()
-                Datalar = Service.ReadData("SELECT * FROM WELVIREX_" & FIRMA_REF & "_ILLER WHERE IL_ADI LIKE ▓░" & TextBox2.Text & "░▓", SaveCommand)
+                Datalar = Service.ReadData("SELECT * FROM WELVIREX_" & FIRMA_REF & "_ILLER WHERE IL_ADI LIKE " & SqlMetin("░" & TextBox2.Text & "░"), SaveCommand)
                 DataGridView3.DataSource = Datalar.Tables(0)
                 GridSetings2()
                 TextBox2.Text = ""

@@ -8,7 +8,7 @@ Public Class EskiAlicilar
     Sub BirimListele() '''BİRİM LİSTELENİR''''
         Try
             DATALAR.Tables.Clear()
-            DATALAR = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE ▓░" & FaturaGirisi.AL_UNVANI.Text & "░▓ OR GN_UNVANI LIKE ▓░" & FaturaGirisi.AL_UNVANI.Text & "░▓) AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+            DATALAR = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE " & SqlMetin("░" & FaturaGirisi.AL_UNVANI.Text & "░") & " OR GN_UNVANI LIKE " & SqlMetin("░" & FaturaGirisi.AL_UNVANI.Text & "░") & ") AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
             DataGridView1.DataSource = Datalar.Tables.Item(0)
             GridSetings()
 
@@ -66,7 +66,7 @@ Public Class EskiAlicilar
     Public Sub MusteriSorgula()
         Try
             DATALAR.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓ OR  GN_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓) AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
+            Datalar = Service.ReadData("SELECT REF_KODU,GN_UNVANI,AL_UNVANI,AL_ILCE,AL_IL,ATF_TARIH FROM WELVIREX_" & FIRMA_REF & "_ATFLER WHERE (AL_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & " OR  GN_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & ") AND BIRIM_REF=▓" & SECILEN_BIRIMREF & "▓", SaveCommand)
             DataGridView1.DataSource = Datalar.Tables.Item(0)
             GridSetings()
             Sorgulama.Text = ""

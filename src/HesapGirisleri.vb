@@ -203,7 +203,7 @@ Public Class HesapGirisleri
 
                 Datalar.Tables.Clear()
 
-                Datalar = Service.ReadData("SELECT REF_KODU,ADI_SOYADI FROM WELVIREX_" & FIRMA_REF & "_HESAPLAR WHERE ADI_SOYADI LIKE ▓░" & TextBox1.Text & "░▓", SaveCommand)
+                Datalar = Service.ReadData("SELECT REF_KODU,ADI_SOYADI FROM WELVIREX_" & FIRMA_REF & "_HESAPLAR WHERE ADI_SOYADI LIKE " & SqlMetin("░" & TextBox1.Text & "░"), SaveCommand)
 
                 DataGridView1.DataSource = Datalar.Tables(0)
 

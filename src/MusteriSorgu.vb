@@ -76,7 +76,7 @@ Public Class MusteriSorgu
     Sub MusteriSorgula()
         Try
             Datalar.Tables.Clear()
-            Datalar = Service.ReadData("SELECT REF_KODU,MUSTERI_KODU,MUSTERI_UNVANI,ILCE_ADI,SEHIR_ADI,VERGI_DA,VERGI_NO FROM WELVIREX_" & FIRMA_REF & "_SOZLESME WHERE MUSTERI_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓", SaveCommand)
+            Datalar = Service.ReadData("SELECT REF_KODU,MUSTERI_KODU,MUSTERI_UNVANI,ILCE_ADI,SEHIR_ADI,VERGI_DA,VERGI_NO FROM WELVIREX_" & FIRMA_REF & "_SOZLESME WHERE MUSTERI_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░"), SaveCommand)
             Me.DataGridView1.DataSource = Datalar.Tables(0)
             GridSetings()
             Sorgulama.Text = ""

@@ -23,7 +23,7 @@ Public Class TeslimatGirisleri
                 "KULLANICI_ADI=(SELECT ADI_SOYADI FROM WELVIREX_" & FIRMA_REF & "_HESAPLAR WHERE REF_KODU=WELVIREX_" & FIRMA_REF & "_ATFLER.USER_REF)" & _
                 "FROM WELVIREX_" & FIRMA_REF & "_ATFLER " & _
                    "WHERE (ONAY_DURUMU=1 AND TESLIM_DURUMU=0 AND ACTIVE=1) AND VARIS_BIRIM=▓" & SECILEN_BIRIMREF & "▓ " & _
-                   "AND (AL_UNVANI LIKE ▓░" & Sorgulama.Text & "░▓ OR ATF_NO LIKE ▓░" & Sorgulama.Text & "░▓)"
+                   "AND (AL_UNVANI LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & " OR ATF_NO LIKE " & SqlMetin("░" & Sorgulama.Text & "░") & ")"
 
             Datalar.Tables.Clear()
             Datalar = Service.ReadData(SendCommand, SaveCommand)
