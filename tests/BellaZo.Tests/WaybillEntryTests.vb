@@ -113,12 +113,18 @@ Public Class WaybillEntryTests
             Correct(g, "WAYBILL DÜZELTME", "FATURA İPTAL") : state()
             Correct(g, "WAYBILL DÜZELTME", "FATURA YAZ") : state()
             Correct(g, "WAYBILL DÜZELTME", "ATF İPTAL") : state()
+            Fill(g, "WAYBILL O'NEIL", "1")
+            g.FATURA_DURUMU.Checked = False
+            g.BARKOD_DURUMU.Checked = False
+            g.Button_Kaydetme.PerformClick()
+            Correct(g, "WAYBILL O'NEIL", "ATF İPTAL")
         End Sub))
         Dim invoice = {"SEÇİLEN ATF FATURALANDIRILMAMIŞ. FATURALANDIRMAK İSTER MİSİNİZ?", "FATURALANDIRMA İŞLEMİ TAMAMLANDI. FATURAYI YAZDIRMAK İSTER MİSİNİZ?"}
         Assert.Equal({Confirm, "ATF TEKRAR YAZDIRMAK İSTEDİĞİNİZDEN EMİN MİSİNİZ?"}.Concat(invoice).Concat({"FATURAYI İPTAL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "FATURA İPTAL İŞLEMİ TAMAMLANDI"}).Concat(invoice).Concat(
-                     {"ATF FATURALANDIRILMIŞ YİNEDE İPTAL ETMEK İSTER MİSİNİZ?", "ATF İPTAL İŞLEMİ TAMAMLANDI"}), messages)
+                     {"ATF FATURALANDIRILMIŞ YİNEDE İPTAL ETMEK İSTER MİSİNİZ?", "ATF İPTAL İŞLEMİ TAMAMLANDI", Confirm, "ATF İPTAL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "ATF İPTAL İŞLEMİ TAMAMLANDI"}), messages)
         Dim second = TAMAMLA10(CStr(Val(before(1)) + 1))
         Assert.Equal({before(1) & "|True|True", "|False|True", second & "|True|True", "|False|False"}, rows)
+        Assert.False(CBool(Saved("WAYBILL O'NEIL")("ACTIVE")))
         Assert.Equal(TAMAMLA10(CStr(Val(before(1)) + 2)), Numbers()(1))
         Assert.Matches("^=== AtfYazdirma.rpt\n[^\n]*\n=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & before(1) & "[^\n]*AL_UNVANI=WAYBILL DÜZELTME[^\n]*\n=== FauraYazdirma.rpt\n[^\n]*FATURA_NO=" & second & "[^\n]*\n$", printed)
     End Sub
@@ -267,7 +273,7 @@ Public Class WaybillEntryTests
     End Function
 
     Private Shared Function Saved(ByVal receiver As String) As DataRow
-        Return Session.Rows("SELECT * FROM WELVIREX_001_ATFLER WHERE AL_UNVANI=▓" & receiver & "▓ AND BIRIM_REF=" & unitRef)(0)
+        Return Session.Rows("SELECT * FROM WELVIREX_001_ATFLER WHERE AL_UNVANI=" & SqlMetin(receiver) & " AND BIRIM_REF=" & unitRef)(0)
     End Function
 
     ''' <summary>What the Crystal stand-in printed (PrintToPrinter) while work ran.</summary>
