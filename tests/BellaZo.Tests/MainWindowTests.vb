@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 5: the login (Giris) and the main window's (Ana_Menu) own jobs.</summary>
+''' <summary>The login (Giris) and the main window's (Ana_Menu) own jobs.</summary>
 Public Class MainWindowLoginTests
 
     ''' <summary>Drives Giris alone, as Ana_Menu_Load shows it, without AnaGiris (which ends the program on a refusal).</summary>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' HAREKET YÖNETİMİ (issue 7): each screen is opened as the program does (Ana_Menu's MenuLogo1 →
+''' HAREKET YÖNETİMİ: each screen is opened as the program does (Ana_Menu's MenuLogo1 →
 ''' HareketYonetimi_Menu → tile). Set-up waybills carry names beginning "MVT7" and ATF dates in March
 ''' 1987, one day per test, and are found by them.
 ''' </summary>

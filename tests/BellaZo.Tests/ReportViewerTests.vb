@@ -1,6 +1,6 @@
 Imports CrystalDecisions.CrystalReports.Engine
 
-''' <summary>Issue 4: the report classes reach Rapor_Menu's viewer (Crystal stand-in) with their rows.</summary>
+''' <summary>The report classes reach Rapor_Menu's viewer (Crystal stand-in) with their rows.</summary>
 Public Class ReportViewerTests
 
     <Fact>

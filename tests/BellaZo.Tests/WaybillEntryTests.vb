@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' Issue 6: PERAKENDE FATURA GİRİŞİ (FaturaGirisi), on a branch unit of this class (its own numbers, barcode
+''' PERAKENDE FATURA GİRİŞİ (FaturaGirisi), on a branch unit of this class (its own numbers, barcode
 ''' settings and unapproved waybills) whose receivers in WBKENT/WBSEMT go to the seeded unit's hinterland.
 ''' </summary>
 Public Class WaybillEntryTests
