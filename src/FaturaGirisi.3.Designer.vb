@@ -1,4 +1,0 @@
-Partial Class FaturaGirisi
-    Inherits System.Windows.Forms.Form
-
-End Class
