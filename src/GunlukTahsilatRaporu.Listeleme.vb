@@ -51,9 +51,9 @@ Partial Public Class GunlukTahsilatRaporu
         Try
             Datalar.Tables.Clear()
             GırısData = Service.ReadData("SELECT TOP 1 REF_KODU FROM WELVIREX_FIRMA", SaveCommand)
-            For Each XXKLM As DataRow In GırısData.Tables(0).Rows
+            For Each GırısRow As DataRow In GırısData.Tables(0).Rows
 
-                If XXKLM("REF_KODU") >= 1 Then
+                If GırısRow("REF_KODU") >= 1 Then
 
                     BEKLEYIN.Visible = True
                     DetayPanel.Visible = False
