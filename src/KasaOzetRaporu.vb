@@ -181,8 +181,7 @@ Public Class KasaOzetRaporu
 
     Public Sub RaporBirimiAl()
         Try
-            Dim BirimData As DataSet
-            BirimData = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
+            Dim BirimData As DataSet = Service.ReadData("SELECT REF_KODU FROM WELVIREX_" & FIRMA_REF & "_BIRIMLER WHERE BIRIM_KODU=▓" & Mid(BIRIM_LISTESI.Text, 1, 3) & "▓", SaveCommand)
 
             For Each gelen As DataRow In BirimData.Tables(0).Rows
                 RAPOR_BIRIMI = gelen("REF_KODU")
