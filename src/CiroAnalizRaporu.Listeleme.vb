@@ -43,7 +43,7 @@ Partial Public Class CiroAnalizRaporu
 
     End Sub
 
-    Sub CikicKargoListe()
+    Sub CiroAnalizListe()
 
             Try
                 Datalar.Tables.Clear()
@@ -131,7 +131,7 @@ Partial Public Class CiroAnalizRaporu
                     DataGridView1.Visible = True
                     DipToplam.Visible = True
                     DetayPanel.Visible = False
-                    CikicKargoListe()
+                    CiroAnalizListe()
                     BEKLEYIN.Visible = False
                 End If
             Next

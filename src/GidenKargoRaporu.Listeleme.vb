@@ -14,7 +14,7 @@ Partial Public Class GidenKargoRaporu
 
     End Sub
 
-    Private Sub CikanKargoListesi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GidenKargoRaporu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Temizle()
         BEKLEYIN.Visible = False
         RAPOR_BIRIMI = SECILEN_BIRIMREF
@@ -40,7 +40,7 @@ Partial Public Class GidenKargoRaporu
         RaporBirimiAl()
     End Sub
 
-    Public Sub CikicKargoListe()
+    Public Sub GidenKargoListe()
 
         Try
             Datalar.Tables.Clear()
@@ -122,7 +122,7 @@ Partial Public Class GidenKargoRaporu
                     DataGridView1.Visible = True
                     DipToplam.Visible = True
                     DetayPanel.Visible = False
-                    CikicKargoListe()
+                    GidenKargoListe()
                     BEKLEYIN.Visible = False
                 End If
             Next

@@ -60,7 +60,7 @@ Partial Public Class GunlukTahsilatRaporu
                     DataGridView1.Visible = True
                     DipToplam.Visible = True
                     DetayPanel.Visible = False
-                    Call CikicKargoListe()
+                    Call TahsilatListe()
                     BEKLEYIN.Visible = False
                 End If
             Next
@@ -70,7 +70,7 @@ Partial Public Class GunlukTahsilatRaporu
         End Try
     End Sub
 
-    Sub CikicKargoListe()
+    Sub TahsilatListe()
         Dim i As Integer
         Try
             Datalar.Tables.Clear()
