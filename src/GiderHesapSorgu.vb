@@ -42,7 +42,7 @@ Public Class GiderHesapSorgu
 
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
 
-        If e.RowIndex < 0 OrElse e.RowIndex >= DataGridView1.Rows.Count Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
 
         If SORGU_TALEP = "KASA FİŞİ" Then
             KasaFisi.SECILEN_REF.Text = DataGridView1.Rows(e.RowIndex).Cells("REF_KODU").Value
