@@ -114,7 +114,7 @@ Public Class FaturaBorclandir
                 If Seciminiz = vbYes Then
                     Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET TAHSILAT_BIRIM=" & VARIS_REFKODU & " WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
 
-                    Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓0▓,▓" & ISLEM_TARIHI.Text & "▓,▓" & GECICI_REF & "▓,▓" & SECILEN_BIRIMREF & "▓,▓" & VARIS_REFKODU & "▓,▓" & YONLENDIRME_NEDENI.Text & "▓,▓TAHSILAT BORÇLANDIRMA▓)", SaveCommand)
+                    Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓0▓,▓" & ISLEM_TARIHI.Text & "▓,▓" & GECICI_REF & "▓,▓" & SECILEN_BIRIMREF & "▓,▓" & VARIS_REFKODU & "▓," & SqlMetin(YONLENDIRME_NEDENI.Text) & ",▓TAHSILAT BORÇLANDIRMA▓)", SaveCommand)
 
                     Temizle()
                     TahsilatFaturaları()

@@ -41,7 +41,7 @@ Public Class MovementTests
                                        Dim s = CType(f, FaturaBorclandir)
                                        List(s.Sorgulama, s.AramaButtonu, s.DataGridView1, "MVT7 BORC ALICI")
                                        Choose(s.BIRIM_LISTESI)
-                                       s.YONLENDIRME_NEDENI.Text = "MVT7 BORC NEDENI"
+                                       s.YONLENDIRME_NEDENI.Text = "MVT7 ALICI'NIN BORCU"
                                        Press(Find(f, "Button2"))
                                    End Sub)
         Assert.Contains("BELİRTİLEN ŞUBEYE TAHSILAT BORÇLANDIRMASI YAPILDI", said)
@@ -49,7 +49,7 @@ Public Class MovementTests
         Dim m = Session.Rows("SELECT * FROM WELVIREX_001_SEFERDTY WHERE ATF_REF=" & atf)
         Assert.Equal(1, m.Count)
         Assert.Equal("TAHSILAT BORÇLANDIRMA", m(0)("ISLEM_TIPI"))
-        Assert.Equal("MVT7 BORC NEDENI", m(0)("KISA_ACIKLAMA"))
+        Assert.Equal("MVT7 ALICI'NIN BORCU", m(0)("KISA_ACIKLAMA"))
         Assert.Equal("1", m(0)("CIKIS_BIRIM").ToString)
         Assert.Equal(sube, m(0)("VARIS_BIRIM").ToString)
         Assert.Equal(CDate(BU_GUN).Date, CDate(m(0)("TARIH")))
