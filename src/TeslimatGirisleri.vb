@@ -174,8 +174,8 @@ Public Class TeslimatGirisleri
             Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET TESLIM_DURUMU=▓" & TESLIM_DURUMU.Checked & _
                              "▓,TESLIM_TARIHI=▓" & Mid(TESLIM_TARIHI.Text, 1, 10) & _
                              "▓,TESLIM_SAAT=▓" & Mid(TESLIM_SAAT.Text, 1, 5) & _
-                             "▓,TESLIM_ALAN=▓" & TESLIM_ALAN.Text & "▓,TC_KIMLIK=▓" & TC_KIMLIK.Text & _
-                             "▓,DEVIR_NEDENI=▓" & DEVIR_NEDENI.Text & "▓,ZIMMET_BIRIM=▓" & SECILEN_BIRIMREF & "▓ " & _
+                             "▓,TESLIM_ALAN=" & SqlMetin(TESLIM_ALAN.Text) & ",TC_KIMLIK=" & SqlMetin(TC_KIMLIK.Text) & _
+                             ",DEVIR_NEDENI=" & SqlMetin(DEVIR_NEDENI.Text) & ",ZIMMET_BIRIM=▓" & SECILEN_BIRIMREF & "▓ " & _
                              "WHERE REF_KODU=▓" & GECICI_REF & "▓", SaveCommand)
 
             Temizle()

@@ -19,14 +19,14 @@ Public Class MovementTests
                                        Dim s = CType(f, TeslimatGirisleri)
                                        List(s.Sorgulama, s.AramaButtonu, s.DataGridView1, "MVT7 TESLIM ALICI")
                                        s.TESLIM_DURUMU.Checked = True
-                                       s.TESLIM_ALAN.Text = "AYSE KARA"
+                                       s.TESLIM_ALAN.Text = "AYSE O'KARA"
                                        s.TC_KIMLIK.Text = "12345678901"
                                        Press(Find(f, "Button2"))
                                    End Sub)
         Assert.Contains("KARGO TESLİM BİLSİ KAYIT EDİLDİ", said)
         Dim r = Session.Rows("SELECT * FROM WELVIREX_001_ATFLER WHERE REF_KODU=" & atf)(0)
         Assert.True(CBool(r("TESLIM_DURUMU")))
-        Assert.Equal("AYSE KARA", r("TESLIM_ALAN"))
+        Assert.Equal("AYSE O'KARA", r("TESLIM_ALAN"))
         Assert.Equal("12345678901", r("TC_KIMLIK"))
         Assert.Equal("NORMAL TESLİMAT", r("DEVIR_NEDENI"))
         Assert.Equal(1, CInt(r("ZIMMET_BIRIM")))
