@@ -252,7 +252,7 @@ Public Class SeferIslemleri
         Seciminiz = MsgBox("SEFER EKLEMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", MsgBoxStyle.YesNo, "WELVIREX YAZILIM")
         If Seciminiz = MsgBoxResult.Yes Then
             Try
-                Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFEROZT(TARIH,BIRIM_REF,SEFER_TIPI,ARAC_PLAKA,ARAC_TIPI,ADI_SOYADI,TTI_NO,MUHUR_NO,CIKIS_BIRIM,VARIS_BIRIM,SEFER_DURUMU) VALUES(▓" & DateKaydet(SEFER_TARIHI.Text) & "▓,▓" & SECILEN_BIRIMREF & "▓,▓" & SEFER_TIPI.Text & "▓,▓" & ARAC_PLAKA.Text & "▓,▓" & ARAC_TIPI.Text & "▓,▓" & ADI_SOYADI.Text & "▓,▓" & TTI_NO.Text & "▓,▓" & MUHUR_NO.Text & "▓,▓" & CIKIS_REF & "▓,▓" & VARIS_REF & "▓,▓0▓)", SaveCommand)
+                Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFEROZT(TARIH,BIRIM_REF,SEFER_TIPI,ARAC_PLAKA,ARAC_TIPI,ADI_SOYADI,TTI_NO,MUHUR_NO,CIKIS_BIRIM,VARIS_BIRIM,SEFER_DURUMU) VALUES(▓" & DateKaydet(SEFER_TARIHI.Text) & "▓,▓" & SECILEN_BIRIMREF & "▓,▓" & SEFER_TIPI.Text & "▓," & SqlMetin(ARAC_PLAKA.Text) & "," & SqlMetin(ARAC_TIPI.Text) & "," & SqlMetin(ADI_SOYADI.Text) & "," & SqlMetin(TTI_NO.Text) & "," & SqlMetin(MUHUR_NO.Text) & ",▓" & CIKIS_REF & "▓,▓" & VARIS_REF & "▓,▓0▓)", SaveCommand)
                 MsgBox("SEFER EKLEME İŞLEMİ TAMAMLANDI. YENİ SEFERİ SEÇEREK KARGOLARI EKLEYEBİLİRSİNİZ.", , "WELVIREX YAZILIM")
                 OzetseferListele()
 
@@ -339,7 +339,7 @@ Public Class SeferIslemleri
                         If SonFaturaSet.Tables(0).Rows.Count <= 0 Then
 
 
-                            Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓" & SEFER_REF & "▓,▓" & DateKaydet(SEFER_TARIHI.Text) & "▓,▓" & oku.Cells("REF_KODU").Value & "▓,▓" & CIKIS_REF & "▓,▓" & VARIS_REF & "▓,▓" & ARAC_PLAKA.Text & "▓,▓" & SEFER_TIPI.Text & "▓)", SaveCommand)
+                            Service.SendData("INSERT INTO WELVIREX_" & FIRMA_REF & "_SEFERDTY(SEFER_REF,TARIH,ATF_REF,CIKIS_BIRIM,VARIS_BIRIM,KISA_ACIKLAMA,ISLEM_TIPI) VALUES(▓" & SEFER_REF & "▓,▓" & DateKaydet(SEFER_TARIHI.Text) & "▓,▓" & oku.Cells("REF_KODU").Value & "▓,▓" & CIKIS_REF & "▓,▓" & VARIS_REF & "▓," & SqlMetin(ARAC_PLAKA.Text) & ",▓" & SEFER_TIPI.Text & "▓)", SaveCommand)
                             If SEFER_TIPI.Text = "ARAÇ YÜKLEME" Then
                                 Service.SendData("UPDATE WELVIREX_" & FIRMA_REF & "_ATFLER SET CIKIS_DURUMU=1,ZIMMET_BIRIM=▓" & VARIS_REF & "▓,SEFER_REF=▓" & SEFER_REF & "▓ WHERE REF_KODU=▓" & oku.Cells("REF_KODU").Value & "▓", SaveCommand)
                             End If

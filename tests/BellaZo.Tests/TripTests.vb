@@ -87,7 +87,7 @@ Public Class TripTests
                 If i = 1 Then s.CIKIS_MERKEZI.SelectedItem = UnitB
                 s.ARAC_PLAKA.SelectedItem = Plate
                 s.TTI_NO.Text = "TTI808-E" & i
-                s.MUHUR_NO.Text = "M808-E" & i
+                s.MUHUR_NO.Text = "M'808-E" & i
                 s.Button1.PerformClick()
             Next
         End Sub)
@@ -95,7 +95,7 @@ Public Class TripTests
         Assert.Equal({"ARAÇ YÜKLEME", "ARAÇ İNDİRME", "ŞUBE DAĞITIM", "ŞUBE ZİMMETİ", "ŞUBE ARAÇ ZİMMET"}, made.Cast(Of DataRow)().Select(Function(r) r("SEFER_TIPI").ToString()))
         Assert.Equal({"1>" & refB, refB & ">1", "1>1", "1>1", "1>1"}, made.Cast(Of DataRow)().Select(Function(r) r("CIKIS_BIRIM").ToString() & ">" & r("VARIS_BIRIM").ToString()))
         For Each r As DataRow In made
-            Assert.Equal({"1", Plate, "KAMYON", "SEFER SÜRÜCÜSÜ", "M808" & r("TTI_NO").ToString().Substring(6), "False"},
+            Assert.Equal({"1", Plate, "KAMYON", "SEFER SÜRÜCÜSÜ", "M'808" & r("TTI_NO").ToString().Substring(6), "False"},
                          {r("BIRIM_REF").ToString(), r("ARAC_PLAKA").ToString(), r("ARAC_TIPI").ToString(), r("ADI_SOYADI").ToString(), r("MUHUR_NO").ToString(), r("SEFER_DURUMU").ToString()})
         Next
     End Sub
@@ -150,6 +150,7 @@ Public Class TripTests
         SetUp()
         Dim atf As String = Waybill("SEFER ALICI YÜKLE", "▓1▓", refB)
         Dim tripRef As String = Trip("TTI808-Y", "ARAÇ YÜKLEME", False)
+        Session.Send("UPDATE WELVIREX_001_SEFEROZT SET ARAC_PLAKA=" & SqlMetin("06 TRP'808") & " WHERE REF_KODU=▓" & tripRef & "▓")    ' a plate typed with a quote
         Dim loaded As String = "", unloaded As String = ""
         Dim messages = OnTrips(DialogResult.Yes, Sub(s)
             SelectTrip(s, "TTI808-Y")
@@ -160,7 +161,7 @@ Public Class TripTests
             s.Button5.PerformClick()
             unloaded = State(atf, tripRef) & "|" & Keys(s.DataGridView2).Contains(atf) & "|" & s.DataGridView3.Rows.Count
         End Sub)
-        Assert.Equal("True," & refB & "," & tripRef & "|" & tripRef & "," & atf & ",1," & refB & "," & Plate & ",ARAÇ YÜKLEME|False|" & atf, loaded)
+        Assert.Equal("True," & refB & "," & tripRef & "|" & tripRef & "," & atf & ",1," & refB & ",06 TRP'808,ARAÇ YÜKLEME|False|" & atf, loaded)
         Assert.Equal("1,0||True|0", unloaded.Substring(unloaded.IndexOf(","c) + 1))    ' back with unit 1, out of the trip (CIKIS_DURUMU stays as it was: O10)
         Assert.Equal({"SEÇİLEN KARGOLAR SEFERE DAHİL ETMEK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "SEÇİLEN KARGOLAR SEFERE DAHİL EDİLDİ",
                       "SEÇİLEN KARGOLAR SEFERDEN ÇIKARMAK İSTEDİĞİNİZDEN EMİN MİSİNİZ?", "SEÇİLEN KARGOLAR SEFERDEN ÇIKARTTILDI"}, messages)
